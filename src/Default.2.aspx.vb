@@ -83,11 +83,11 @@ Partial Public Class inscritos1
         Dim Ta As New DSInscritosTableAdapters.inscritosTableAdapter
         Select Case Criterio
             Case "nombre"
-                Ta.FillByNombre(Ds.inscritos, Session("evento"), "%" & Parametro & "%")
+                Ta.FillByNombre(Ds.inscritos, Parametro, Session("evento"))
             Case "cuota"
-                Ta.FillByCuota(Ds.inscritos, Session("evento"), Parametro)
+                Ta.FillByCuota(Ds.inscritos, Parametro, Session("evento"))
             Case "empresa"
-                Ta.FillByEmpresa(Ds.inscritos, Session("evento"), "%" & Parametro & "%")
+                Ta.FillByEmpresa(Ds.inscritos, Session("evento"), Parametro)
             Case "contactado"
                 Ta.FillByContactado(Ds.inscritos, Session("evento"), Parametro)
             Case "confirmado"
@@ -640,6 +640,14 @@ Partial Public Class inscritos1
         actualizado = GRDtrayectos.Rows(e.RowIndex)
         If Not actualizado Is Nothing Then
             Dim idActualizado As String = GRDtrayectos.DataKeys(e.RowIndex).Value
+            ta.FillById(ds.trallectos, idActualizado)
+            ds.trallectos(variable).transporte = DirectCast(actualizado.FindControl("DRTTransporte"), DropDownList).SelectedValue
+            If DirectCast(actualizado.FindControl("TXTTEOrigen"), TextBox).Text <> "" Then ds.trallectos(variable).origen = DirectCast(actualizado.FindControl("TXTTEOrigen"), TextBox).Text
+            If DirectCast(actualizado.FindControl("TXTTEDestino"), TextBox).Text <> "" Then ds.trallectos(variable).destino = DirectCast(actualizado.FindControl("TXTTEDestino"), TextBox).Text
+            If DirectCast(actualizado.FindControl("TXTTESalida"), TextBox).Text <> "" Then ds.trallectos(variable).salida = CDate(DirectCast(actualizado.FindControl("TXTTESalida"), TextBox).Text)
+            If DirectCast(actualizado.FindControl("TXTTELlegada"), TextBox).Text <> "" Then ds.trallectos(variable).llegada = CDate(DirectCast(actualizado.FindControl("TXTTELlegada"), TextBox).Text)
+            If DirectCast(actualizado.FindControl("TXTTELocalizador"), TextBox).Text <> "" Then ds.trallectos(variable).localizador = DirectCast(actualizado.FindControl("TXTTELocalizador"), TextBox).Text
+            ta.Update(ds.trallectos)
             GRDtrayectos.EditIndex = -1
             LlenaGridTrayectos()
             UPGViajes.Update()

@@ -18,12 +18,12 @@ Public Class evento
         tacliente.FillById(dsClientes.clientes, dsEventos.eventos(0).cliente)
         LBLCliente.Text = dsClientes.clientes(0).nombre
         If Not dsEventos.eventos(0).IsimagenNull Then
-            IMGEvento.ImageUrl = "~/imagenes/logo_eventos/" & dsEventos.eventos(0).imagen
+            IMGEvento.ImageUrl = "~/Imagenes/logo_eventos/" & dsEventos.eventos(0).imagen
             FUImagen.Enabled = False
             BTNIBorrar.Enabled = True
         Else
             FUImagen.Enabled = True
-            IMGEvento.ImageUrl = "~/imagenes/CabeceraEventos.jpg"
+            IMGEvento.ImageUrl = "~/Imagenes/CabeceraEventos.jpg"
             BTNIBorrar.Enabled = False
         End If
 
@@ -362,7 +362,7 @@ Public Class evento
 
         TA.FillById(ds.eventos, CType(Session("evento"), Integer))
         If Not ds.eventos(0).IsimagenNull Then
-            IMGEvento.ImageUrl = "~/imagenes/CabeceraEventos.jpg"
+            IMGEvento.ImageUrl = "~/Imagenes/CabeceraEventos.jpg"
             ds.eventos(0).imagen = Nothing
             TA.Update(ds.eventos)
             FUImagen.Enabled = True

@@ -19,12 +19,12 @@ Public Class evento1
         LBLCliente.Text = dsclientes.clientes(0).nombre
 
         If Not dseventos.eventos(0).IsimagenNull Then
-            IMGEvento.ImageUrl = "~/imagenes/logo_eventos/" & dseventos.eventos(0).imagen
+            IMGEvento.ImageUrl = "~/Imagenes/logo_eventos/" & dseventos.eventos(0).imagen
             FUImagen.Enabled = False
             BTNIBorrar.Enabled = True
         Else
             FUImagen.Enabled = True
-            IMGEvento.ImageUrl = "~/imagenes/CabeceraEventos.jpg"
+            IMGEvento.ImageUrl = "~/Imagenes/CabeceraEventos.jpg"
             BTNIBorrar.Enabled = False
         End If
     End Sub
@@ -176,7 +176,7 @@ Public Class evento1
 
         evento.FillById(dseventos.eventos, Session("evento"))
         If Not dseventos.eventos(0).IsimagenNull Then
-            IMGEvento.ImageUrl = "~/imagenes/CabeceraEventos.jpg"
+            IMGEvento.ImageUrl = "~/Imagenes/CabeceraEventos.jpg"
             dseventos.eventos(0).imagen = Nothing
             evento.Update(dseventos.eventos)
 

@@ -138,13 +138,13 @@ Public Class inscritos
 
         Select Case Criterio
             Case "nombre"
-                Adaptador.FillByNombre(DSInscritos.inscritos, Session("evento"), "%" & Parametro & "%")
+                Adaptador.FillByNombre(DSInscritos.inscritos, Parametro, Session("evento"))
 
             Case "cuota"
-                Adaptador.FillByCuota(DSInscritos.inscritos, Session("evento"), Parametro)
+                Adaptador.FillByCuota(DSInscritos.inscritos, Parametro, Session("evento"))
 
             Case "empresa"
-                Adaptador.FillByEmpresa(DSInscritos.inscritos, Session("evento"), "%" & Parametro & "%")
+                Adaptador.FillByEmpresa(DSInscritos.inscritos, Session("evento"), Parametro)
 
             Case "contactado"
                 Adaptador.FillByContactado(DSInscritos.inscritos, Session("evento"), Parametro)
@@ -886,7 +886,7 @@ Public Class inscritos
         If TXTVCoste.Text = "" Then Coste = 0 Else Coste = CDbl(TXTVCoste.Text)
         If TXTVPeaje.Text = "" Then Peaje = 0 Else Peaje = CDbl(TXTVPeaje.Text)
 
-        Return CDbl(TXTVTotal.Text)
+        Return Billetes + Coste + Peaje
     End Function
     Protected Sub LimpiaNuevoTrayecto()
         TXTTNDestino.Text = ""
@@ -1040,6 +1040,14 @@ Public Class inscritos
             Dim Id As String
 
             Id = GRDtrayectos.DataKeys(e.RowIndex).Value
+            Adaptador.FillById(DSViajes.trallectos, Id)
+            DSViajes.trallectos(Fila).transporte = DirectCast(FilaRecord.FindControl("DRTTransporte"), DropDownList).SelectedValue
+            If DirectCast(FilaRecord.FindControl("TXTTEOrigen"), TextBox).Text <> "" Then DSViajes.trallectos(Fila).origen = DirectCast(FilaRecord.FindControl("TXTTEOrigen"), TextBox).Text
+            If DirectCast(FilaRecord.FindControl("TXTTEDestino"), TextBox).Text <> "" Then DSViajes.trallectos(Fila).destino = DirectCast(FilaRecord.FindControl("TXTTEDestino"), TextBox).Text
+            If DirectCast(FilaRecord.FindControl("TXTTESalida"), TextBox).Text <> "" Then DSViajes.trallectos(Fila).salida = CDate(DirectCast(FilaRecord.FindControl("TXTTESalida"), TextBox).Text)
+            If DirectCast(FilaRecord.FindControl("TXTTELlegada"), TextBox).Text <> "" Then DSViajes.trallectos(Fila).llegada = CDate(DirectCast(FilaRecord.FindControl("TXTTELlegada"), TextBox).Text)
+            If DirectCast(FilaRecord.FindControl("TXTTELocalizador"), TextBox).Text <> "" Then DSViajes.trallectos(Fila).localizador = DirectCast(FilaRecord.FindControl("TXTTELocalizador"), TextBox).Text
+            Adaptador.Update(DSViajes.trallectos)
             GRDtrayectos.EditIndex = -1
 
             LlenaGridTrayectos()

@@ -37,7 +37,7 @@ Partial Public Class nivel1
     End Sub
 
     Protected Sub BTNMHome_Click(ByVal sender As System.Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles BTNMHome.Click
-        Response.Redirect("default.aspx")
+        Response.Redirect("Default.3.aspx")
     End Sub
 
     Protected Sub BTNSMClientes_Click(sender As Object, e As System.EventArgs)
