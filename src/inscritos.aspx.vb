@@ -589,7 +589,7 @@ Public Class inscritos
                 Salida = Now()
             End If
         End If
-        Total = DateDiff(DateInterval.Day, Llegada, Salida)
+        Total = DateDiff(DateInterval.Day, CDate(Llegada), CDate(Salida))
         Dim TotalHabitacion As Decimal = Precio * Total
 
         Return TotalHabitacion
