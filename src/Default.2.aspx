@@ -27,7 +27,8 @@
                 <ajaxToolkit:ToggleButtonExtender ID="CHKBContactado_ToggleButtonExtender" runat="server" TargetControlID="CHKBContactado" />
                 <asp:CheckBox ID="CHKBConfirmado" runat="server" Text="Confirmado" />
                 <ajaxToolkit:ToggleButtonExtender ID="CHKConfirmado_ToggleButtonExtender" runat="server" TargetControlID="CHKBConfirmado" />
-                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" ValidationGroup="busqueda" />
+                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" CausesValidation="false"
+                    OnClientClick="return Page_ClientValidate('busqueda');" />
                 <asp:ImageButton ID="BTNCBusqueda" runat="server" ImageUrl="~/Imagenes/botones/limpiar.png" AlternateText="Limpiar búsqueda" ToolTip="Limpiar búsqueda" />
             </ContentTemplate>
         </asp:UpdatePanel>
@@ -112,7 +113,7 @@
                         Provincia: <asp:TextBox ID="TXTEProvincia" runat="server" /></p>
                     <p><asp:TextBox ID="TXTNotas" runat="server" TextMode="MultiLine" Rows="3" Columns="60" />
                         <ajaxToolkit:TextBoxWatermarkExtender ID="TXTNotas_TextBoxWatermarkExtender" runat="server" TargetControlID="TXTNotas" WatermarkText="Notas" /></p>
-                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar inscrito" ToolTip="Guardar inscrito" ValidationGroup="inscrito" />
+                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar inscrito" ToolTip="Guardar inscrito" />
                     <asp:ImageButton ID="BTNMuestraAlojamiento" runat="server" ImageUrl="~/Imagenes/botones/alojamiento.png" AlternateText="Alojamiento" ToolTip="Alojamiento" />
                     <asp:ImageButton ID="BTNMostrarViaje" runat="server" ImageUrl="~/Imagenes/botones/viaje.png" AlternateText="Viaje" ToolTip="Viaje" />
                 </asp:Panel>

@@ -83,17 +83,17 @@ Partial Public Class inscritos1
         Dim Ta As New DSInscritosTableAdapters.inscritosTableAdapter
         Select Case Criterio
             Case "nombre"
-                Ta.FillByNombre(Ds.inscritos, Parametro, Session("evento"))
+                Ta.FillByNombre(Ds.inscritos, Parametro, CInt(Session("evento")))
             Case "cuota"
-                Ta.FillByCuota(Ds.inscritos, Parametro, Session("evento"))
+                Ta.FillByCuota(Ds.inscritos, Parametro, CInt(Session("evento")))
             Case "empresa"
-                Ta.FillByEmpresa(Ds.inscritos, Session("evento"), Parametro)
+                Ta.FillByEmpresa(Ds.inscritos, CInt(Session("evento")), Parametro)
             Case "contactado"
-                Ta.FillByContactado(Ds.inscritos, Session("evento"), Parametro)
+                Ta.FillByContactado(Ds.inscritos, CInt(Session("evento")), Parametro)
             Case "confirmado"
-                Ta.FillByConfirmado(Ds.inscritos, Session("evento"), Parametro)
+                Ta.FillByConfirmado(Ds.inscritos, CInt(Session("evento")), Parametro)
             Case Else
-                Ta.FillByEvento(Ds.inscritos, Session("evento"))
+                Ta.FillByEvento(Ds.inscritos, CInt(Session("evento")))
         End Select
  
         
@@ -366,7 +366,7 @@ Partial Public Class inscritos1
     Protected Sub LimpiaAlojamiento()
         Dim ds As New DSHoteles
         Dim ta As New DSHotelesTableAdapters.habitacionesTableAdapter
-        ta.FillByEvento(ds.habitaciones, Session("evento"))
+        ta.FillByEvento(ds.habitaciones, CInt(Session("evento")))
         If ds.habitaciones.Rows.Count > 1 Then
             Dim Col As System.Data.DataColumn = New DataColumn("hotel_habitacion", Type.GetType("System.String"))
             ds.habitaciones.Columns.Add(Col)
@@ -483,7 +483,7 @@ Partial Public Class inscritos1
             End If
             Dim DRHabitacion As DropDownList = DirectCast(e.Row.FindControl("DREHabitacion"), DropDownList)
             If DRHabitacion IsNot Nothing Then
-                ta.FillByEvento(ds.habitaciones, Session("evento"))
+                ta.FillByEvento(ds.habitaciones, CInt(Session("evento")))
                 If ds.habitaciones.Rows.Count > 1 Then
                     Dim Col As System.Data.DataColumn = New DataColumn("hotel_habitacion", Type.GetType("System.String"))
                     ds.habitaciones.Columns.Add(Col)

@@ -13,7 +13,8 @@
                 TargetControlID="TXTNImporte" Mask="99999,99" MaskType="Number" />
             Tipo: <asp:DropDownList ID="DRNTipo" runat="server" />
             <asp:ImageButton ID="BTNNuevo" runat="server" ImageUrl="~/Imagenes/botones/nuevo.png"
-                AlternateText="Añadir cuota" ToolTip="Añadir cuota" ValidationGroup="cuota" />
+                AlternateText="Añadir cuota" ToolTip="Añadir cuota" CausesValidation="false"
+                    OnClientClick="return Page_ClientValidate('cuota');" />
         </asp:Panel>
         <asp:UpdatePanel ID="UPCuotas" runat="server" UpdateMode="Conditional">
             <ContentTemplate>

@@ -84,6 +84,7 @@ Partial Public Class cuotas
         Handles GRDCuotas.RowCancelingEdit
         ' An EditIndex of -1 leaves edit mode, and the grid must be rebound to show it.
         GRDCuotas.EditIndex = -1
+        Cuota_Nueva.Enabled = True
         Call CargaCuotas()
     End Sub
     Protected Sub GRDCuotas_RowDataBound(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewRowEventArgs) _
@@ -187,6 +188,7 @@ Partial Public Class cuotas
             adap.Update(ds.cuotas)
             'Desactivar la edición y recargar el grido
             GRDCuotas.EditIndex = -1
+            Cuota_Nueva.Enabled = True
             Call CargaCuotas()
         End If
     End Sub

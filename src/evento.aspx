@@ -42,7 +42,7 @@
                         Hora de inicio: <asp:TextBox ID="TXTHInicio" runat="server" />
                         <ajaxToolkit:MaskedEditExtender ID="TXTHInicio_MaskedEditExtender" runat="server" TargetControlID="TXTHInicio" Mask="99:99" MaskType="Time" />
                         <ajaxToolkit:MaskedEditValidator ID="MEVHInicio" runat="server" ControlToValidate="TXTHInicio" ControlExtender="TXTHInicio_MaskedEditExtender"
-                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" /></p>
+                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" EnableClientScript="false" /></p>
                     <p>Fecha de fin: <asp:TextBox ID="TXTFFin" runat="server" />
                         <ajaxToolkit:CalendarExtender ID="TXTFFin_CalendarExtender" runat="server" TargetControlID="TXTFFin" Format="dd/MM/yyyy" />
                         <asp:CompareValidator ID="CVFFin" runat="server" ControlToValidate="TXTFFin" Operator="DataTypeCheck"
@@ -50,7 +50,7 @@
                         <ajaxToolkit:ValidatorCalloutExtender ID="CVFFin_ValidatorCalloutExtender" runat="server" TargetControlID="CVFFin" />
                         Hora de fin: <asp:TextBox ID="TXTHFin" runat="server" />
                         <ajaxToolkit:MaskedEditValidator ID="MEVHFin" runat="server" ControlToValidate="TXTHFin" ControlExtender="TXTHFin_MaskedEditExtender"
-                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" />
+                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" EnableClientScript="false" />
                         <ajaxToolkit:MaskedEditExtender ID="TXTHFin_MaskedEditExtender" runat="server" TargetControlID="TXTHFin" Mask="99:99" MaskType="Time" /></p>
                     <p><asp:CheckBox ID="CHKFinalizado" runat="server" Text="Finalizado" />
                         <ajaxToolkit:ToggleButtonExtender ID="CHKFinalizado_ToggleButtonExtender" runat="server" TargetControlID="CHKFinalizado" />
@@ -65,39 +65,41 @@
                     <p>Contacto: <asp:TextBox ID="TXTContacto" runat="server" />
                         Email: <asp:TextBox ID="TXTMail" runat="server" />
                         Web: <asp:TextBox ID="TXTWeb" runat="server" /></p>
-                    <div id="Panel_servicios" runat="server">
-                        <asp:UpdatePanel ID="UPServicios" runat="server" UpdateMode="Conditional">
-                            <ContentTemplate>
-                                Servicios:<br />
-                                <asp:ListBox ID="LBServicios" runat="server" AutoPostBack="True" Rows="5" />
-                                <asp:Panel ID="PanelBotonesServicios" runat="server">
-                                    Servicio: <asp:TextBox ID="TXTServicio" runat="server" />
-                                    <asp:RequiredFieldValidator ID="RFVServicio" runat="server" ControlToValidate="TXTServicio"
-                                        ErrorMessage="Escriba el servicio" Text="*" ValidationGroup="servicio" />
-                                    <ajaxToolkit:ValidatorCalloutExtender ID="RFVServicio_ValidatorCalloutExtender" runat="server" TargetControlID="RFVServicio" />
-                                    <asp:CheckBox ID="CHKContratado" runat="server" Text="Contratado" />
-                                    Venta: <asp:TextBox ID="TXTVenta" runat="server" />
-                                    <asp:CompareValidator ID="CVVenta" runat="server" ControlToValidate="TXTVenta" Operator="DataTypeCheck"
-                                        Type="Double" ErrorMessage="Importe no válido" Text="*" ValidationGroup="servicio" />
-                                    <ajaxToolkit:ValidatorCalloutExtender ID="CVVenta_ValidatorCalloutExtender" runat="server" TargetControlID="CVVenta" />
-                                    Coste: <asp:TextBox ID="TXTCoste" runat="server" />
-                                    <asp:CompareValidator ID="CVCoste" runat="server" ControlToValidate="TXTCoste" Operator="DataTypeCheck"
-                                        Type="Double" ErrorMessage="Importe no válido" Text="*" ValidationGroup="servicio" />
-                                    <ajaxToolkit:ValidatorCalloutExtender ID="CVCoste_ValidatorCalloutExtender" runat="server" TargetControlID="CVCoste" />
-                                    <asp:HiddenField ID="HFServicio" runat="server" />
-                                    <asp:ImageButton ID="BTNSGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar servicio" ToolTip="Guardar servicio" ValidationGroup="servicio" />
-                                    <asp:ImageButton ID="BTNSEliminar" runat="server" ImageUrl="~/Imagenes/botones/borrar.png" AlternateText="Borrar servicio" ToolTip="Borrar servicio" />
-                                    <asp:ImageButton ID="BTNSCancelar" runat="server" ImageUrl="~/Imagenes/botones/cancelar.png" AlternateText="Cancelar" ToolTip="Cancelar" />
-                                </asp:Panel>
-                            </ContentTemplate>
-                        </asp:UpdatePanel>
-                    </div>
                     <p>Acciones:<br /><asp:TextBox ID="TXTAccciones" runat="server" TextMode="MultiLine" Rows="3" Columns="60" /></p>
                     <p>Notas:<br /><asp:TextBox ID="TXTNotas" runat="server" TextMode="MultiLine" Rows="3" Columns="60" /></p>
-                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar evento" ToolTip="Guardar evento" ValidationGroup="evento" />
+                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar evento" ToolTip="Guardar evento" CausesValidation="false"
+                        OnClientClick="return Page_ClientValidate('evento');" />
                 </asp:Panel>
             </ContentTemplate>
         </asp:UpdatePanel>
+        <div id="Panel_servicios" runat="server">
+            <asp:UpdatePanel ID="UPServicios" runat="server" UpdateMode="Conditional">
+                <ContentTemplate>
+                    Servicios:<br />
+                    <asp:ListBox ID="LBServicios" runat="server" AutoPostBack="True" Rows="5" />
+                    <asp:Panel ID="PanelBotonesServicios" runat="server">
+                        Servicio: <asp:TextBox ID="TXTServicio" runat="server" />
+                        <asp:RequiredFieldValidator ID="RFVServicio" runat="server" ControlToValidate="TXTServicio"
+                            ErrorMessage="Escriba el servicio" Text="*" ValidationGroup="servicio" />
+                        <ajaxToolkit:ValidatorCalloutExtender ID="RFVServicio_ValidatorCalloutExtender" runat="server" TargetControlID="RFVServicio" />
+                        <asp:CheckBox ID="CHKContratado" runat="server" Text="Contratado" />
+                        Venta: <asp:TextBox ID="TXTVenta" runat="server" />
+                        <asp:CompareValidator ID="CVVenta" runat="server" ControlToValidate="TXTVenta" Operator="DataTypeCheck"
+                            Type="Double" ErrorMessage="Importe no válido" Text="*" ValidationGroup="servicio" />
+                        <ajaxToolkit:ValidatorCalloutExtender ID="CVVenta_ValidatorCalloutExtender" runat="server" TargetControlID="CVVenta" />
+                        Coste: <asp:TextBox ID="TXTCoste" runat="server" />
+                        <asp:CompareValidator ID="CVCoste" runat="server" ControlToValidate="TXTCoste" Operator="DataTypeCheck"
+                            Type="Double" ErrorMessage="Importe no válido" Text="*" ValidationGroup="servicio" />
+                        <ajaxToolkit:ValidatorCalloutExtender ID="CVCoste_ValidatorCalloutExtender" runat="server" TargetControlID="CVCoste" />
+                        <asp:HiddenField ID="HFServicio" runat="server" />
+                        <asp:ImageButton ID="BTNSGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar servicio" ToolTip="Guardar servicio" CausesValidation="false"
+                            OnClientClick="return Page_ClientValidate('servicio');" />
+                        <asp:ImageButton ID="BTNSEliminar" runat="server" ImageUrl="~/Imagenes/botones/borrar.png" AlternateText="Borrar servicio" ToolTip="Borrar servicio" />
+                        <asp:ImageButton ID="BTNSCancelar" runat="server" ImageUrl="~/Imagenes/botones/cancelar.png" AlternateText="Cancelar" ToolTip="Cancelar" />
+                    </asp:Panel>
+                </ContentTemplate>
+            </asp:UpdatePanel>
+        </div>
     </asp:Panel>
     <ajaxToolkit:ModalPopupExtender ID="Modal_Popup" runat="server" TargetControlID="btnShowPopup" PopupControlID="Panel_Popup" />
 </asp:Content>

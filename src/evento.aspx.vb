@@ -163,6 +163,7 @@ Public Class evento
         Try
             If Not IsPostBack Then
                 ' Si no es postback, carga los valores en la forma
+                If Request.QueryString("Clave") <> "" Then Session("evento") = Request.QueryString("Clave")
                 If Not Session("evento") Is Nothing Then
                     CargaEvento(CType(Session("evento"), Integer))
                 Else
@@ -288,7 +289,7 @@ Public Class evento
                 Session("evento") = "1"
             Else
                 Fila = (dsEventos.eventos.Rows.Count - 1)
-                Session("evento") = dsEventos.eventos(Fila - 1).Id + 1
+                Session("evento") = CStr(dsEventos.eventos(Fila - 1).Id + 1)
             End If
         End If
         dsEventos.eventos(Fila).nombre = TXTNombre.Text

@@ -39,12 +39,12 @@
                         Hora de inicio: <asp:TextBox ID="TXTHInicio" runat="server" />
                         <ajaxToolkit:MaskedEditExtender ID="TXTHInicio_MaskedEditExtender" runat="server" TargetControlID="TXTHInicio" Mask="99:99" MaskType="Time" />
                         <ajaxToolkit:MaskedEditValidator ID="MEVHInicio" runat="server" ControlToValidate="TXTHInicio" ControlExtender="TXTHInicio_MaskedEditExtender"
-                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" /></p>
+                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" EnableClientScript="false" /></p>
                     <p>Fecha de fin: <asp:TextBox ID="TXTFFin" runat="server" />
                         <ajaxToolkit:CalendarExtender ID="TXTFFin_CalendarExtender" runat="server" TargetControlID="TXTFFin" Format="dd/MM/yyyy" />
                         Hora de fin: <asp:TextBox ID="TXTHFin" runat="server" />
                         <ajaxToolkit:MaskedEditValidator ID="MEVHFin" runat="server" ControlToValidate="TXTHFin" ControlExtender="TXTHFin_MaskedEditExtender"
-                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" />
+                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" EnableClientScript="false" />
                         <ajaxToolkit:MaskedEditExtender ID="TXTHFin_MaskedEditExtender" runat="server" TargetControlID="TXTHFin" Mask="99:99" MaskType="Time" /></p>
                     <p><asp:CheckBox ID="CHKFinalizado" runat="server" Text="Finalizado" />
                         <ajaxToolkit:ToggleButtonExtender ID="CHKFinalizado_ToggleButtonExtender" runat="server" TargetControlID="CHKFinalizado" />
@@ -61,7 +61,8 @@
                         Web: <asp:TextBox ID="TXTWeb" runat="server" /></p>
                     <p>Acciones:<br /><asp:TextBox ID="TXTAccciones" runat="server" TextMode="MultiLine" Rows="3" Columns="60" /></p>
                     <p>Notas:<br /><asp:TextBox ID="TXTNotas" runat="server" TextMode="MultiLine" Rows="3" Columns="60" /></p>
-                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar evento" ToolTip="Guardar evento" ValidationGroup="evento" />
+                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar evento" ToolTip="Guardar evento" CausesValidation="false"
+                        OnClientClick="return Page_ClientValidate('evento');" />
                 </asp:Panel>
             </ContentTemplate>
         </asp:UpdatePanel>

@@ -142,7 +142,7 @@ Public Class evento1
         Else
             evento.Fill(dseventos.eventos)
             dseventos.eventos.Rows.Add()
-            If dseventos.eventos.Rows.Count = 1 Then Session("evento") = "1" Else : fila_evento = dseventos.eventos.Rows.Count - 1 : Session("evento") = dseventos.eventos(fila_evento - 1).Id + 1
+            If dseventos.eventos.Rows.Count = 1 Then Session("evento") = "1" Else : fila_evento = dseventos.eventos.Rows.Count - 1 : Session("evento") = CStr(dseventos.eventos(fila_evento - 1).Id + 1)
         End If
 
         dseventos.eventos(fila_evento).nombre = TXTNombre.Text

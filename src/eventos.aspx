@@ -21,7 +21,8 @@
                     ErrorMessage="Escriba el texto a buscar" Text="*" ValidationGroup="busqueda" />
                 <ajaxToolkit:ValidatorCalloutExtender ID="RFVParametro_ValidatorCalloutExtender" runat="server" TargetControlID="RFVParametro" />
                 <asp:DropDownList ID="DRBCliente" runat="server" />
-                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" ValidationGroup="busqueda" />
+                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" CausesValidation="false"
+                    OnClientClick="return Page_ClientValidate('busqueda');" />
                 <asp:ImageButton ID="BTNCBusqueda" runat="server" ImageUrl="~/Imagenes/botones/limpiar.png" AlternateText="Limpiar búsqueda" ToolTip="Limpiar búsqueda" />
             </ContentTemplate>
         </asp:UpdatePanel>

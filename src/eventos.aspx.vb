@@ -159,8 +159,8 @@ Public Class eventos
     End Sub
 
     Protected Sub BTNNuevo_Evento_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles BTNNuevo_Evento.Click
-        ' An empty value, unlike a row key, marks a new event for evento.aspx.
-        Session("evento") = ""
+        ' No value, unlike a row key, marks a new event for evento.aspx.
+        Session("evento") = Nothing
         Response.Redirect("evento.aspx")
     End Sub
 End Class

@@ -63,7 +63,8 @@
                         Web: <asp:TextBox ID="TXTWeb" runat="server" />
                         Email: <asp:TextBox ID="TXTMail" runat="server" /></p>
                     <p>Notas:<br /><asp:TextBox ID="TXTotas" runat="server" TextMode="MultiLine" Rows="3" Columns="60" /></p>
-                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar hotel" ToolTip="Guardar hotel" ValidationGroup="hotel" />
+                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar hotel" ToolTip="Guardar hotel" CausesValidation="false"
+                        OnClientClick="return Page_ClientValidate('hotel');" />
                 </asp:Panel>
             </ContentTemplate>
         </asp:UpdatePanel>
@@ -84,7 +85,8 @@
                         <ajaxToolkit:ValidatorCalloutExtender ID="CMVPrecio_ValidatorCalloutExtender" runat="server" TargetControlID="CMVPrecio" />
                         <ajaxToolkit:MaskedEditExtender ID="TXTNPrecio_MaskedEditExtender" runat="server" TargetControlID="TXTNPrecio" Mask="99999,99" MaskType="Number" />
                         Evento: <asp:DropDownList ID="DRNEvento" runat="server" />
-                        <asp:ImageButton ID="BTNNuevaHabitacion" runat="server" ImageUrl="~/Imagenes/botones/nuevo.png" AlternateText="Añadir habitación" ToolTip="Añadir habitación" ValidationGroup="habitacion" /></p>
+                        <asp:ImageButton ID="BTNNuevaHabitacion" runat="server" ImageUrl="~/Imagenes/botones/nuevo.png" AlternateText="Añadir habitación" ToolTip="Añadir habitación" CausesValidation="false"
+                            OnClientClick="return Page_ClientValidate('habitacion');" /></p>
                 </asp:Panel>
                 <asp:GridView ID="GRDEHabitaciones" runat="server" AutoGenerateColumns="False" DataKeyNames="Id">
                     <Columns>

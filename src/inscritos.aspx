@@ -30,7 +30,8 @@
                 <ajaxToolkit:ToggleButtonExtender ID="CHKBContactado_ToggleButtonExtender" runat="server" TargetControlID="CHKBContactado" />
                 <asp:CheckBox ID="CHKBConfirmado" runat="server" Text="Confirmado" />
                 <ajaxToolkit:ToggleButtonExtender ID="CHKConfirmado_ToggleButtonExtender" runat="server" TargetControlID="CHKBConfirmado" />
-                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" ValidationGroup="busqueda" />
+                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" CausesValidation="false"
+                    OnClientClick="return Page_ClientValidate('busqueda');" />
                 <asp:ImageButton ID="BTNCBusqueda" runat="server" ImageUrl="~/Imagenes/botones/limpiar.png" AlternateText="Limpiar búsqueda" ToolTip="Limpiar búsqueda" />
             </ContentTemplate>
         </asp:UpdatePanel>
@@ -125,7 +126,8 @@
                         Provincia: <asp:TextBox ID="TXTEProvincia" runat="server" /></p>
                     <p><asp:TextBox ID="TXTNotas" runat="server" TextMode="MultiLine" Rows="3" Columns="60" />
                         <ajaxToolkit:TextBoxWatermarkExtender ID="TXTNotas_TextBoxWatermarkExtender" runat="server" TargetControlID="TXTNotas" WatermarkText="Notas" /></p>
-                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar inscrito" ToolTip="Guardar inscrito" ValidationGroup="inscrito" />
+                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar inscrito" ToolTip="Guardar inscrito" CausesValidation="false"
+                        OnClientClick="return Page_ClientValidate('inscrito');" />
                     <asp:ImageButton ID="BTNMuestraAlojamiento" runat="server" ImageUrl="~/Imagenes/botones/alojamiento.png" AlternateText="Alojamiento" ToolTip="Alojamiento" />
                     <asp:ImageButton ID="BTNMostrarViaje" runat="server" ImageUrl="~/Imagenes/botones/viaje.png" AlternateText="Viaje" ToolTip="Viaje" />
                 </asp:Panel>
@@ -157,7 +159,8 @@
                         <asp:CheckBox ID="CHKHInvitado" runat="server" Text="Invitado" />
                         <asp:TextBox ID="TXTHNotas" runat="server" />
                         <ajaxToolkit:TextBoxWatermarkExtender ID="TXTHNotas_TextBoxWatermarkExtender" runat="server" TargetControlID="TXTHNotas" WatermarkText="Notas" />
-                        <asp:ImageButton ID="BTNHNuevo" runat="server" ImageUrl="~/Imagenes/botones/nuevo.png" AlternateText="Añadir estancia" ToolTip="Añadir estancia" ValidationGroup="alojamiento" />
+                        <asp:ImageButton ID="BTNHNuevo" runat="server" ImageUrl="~/Imagenes/botones/nuevo.png" AlternateText="Añadir estancia" ToolTip="Añadir estancia" CausesValidation="false"
+                            OnClientClick="return Page_ClientValidate('alojamiento');" />
                         <asp:ImageButton ID="BTNHCancelar" runat="server" ImageUrl="~/Imagenes/botones/cancelar.png" AlternateText="Cancelar" ToolTip="Cancelar" /></p>
                 </asp:Panel>
             </ContentTemplate>
@@ -215,7 +218,8 @@
                 <asp:ImageButton ID="BTNCerrarViajes" runat="server" ImageUrl="~/Imagenes/botones/cerrar.png" AlternateText="Cerrar" ToolTip="Cerrar" />
                 Viaje
                 <asp:ImageButton ID="BTNNViaje" runat="server" ImageUrl="~/Imagenes/botones/nuevo.png" AlternateText="Nuevo trayecto" ToolTip="Nuevo trayecto" />
-                <asp:ImageButton ID="BTNVGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar viaje" ToolTip="Guardar viaje" ValidationGroup="viaje" />
+                <asp:ImageButton ID="BTNVGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar viaje" ToolTip="Guardar viaje" CausesValidation="false"
+                    OnClientClick="return Page_ClientValidate('viaje');" />
                 <p><asp:CheckBox ID="CHKVClientePasa" runat="server" Text="Solicita billetes" />
                     <ajaxToolkit:ToggleButtonExtender ID="CHKVClientePasa_ToggleButtonExtender" runat="server" TargetControlID="CHKVClientePasa" />
                     <asp:CheckBox ID="CHKPasaCliente" runat="server" Text="Enviado al cliente" />

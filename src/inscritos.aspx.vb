@@ -138,25 +138,25 @@ Public Class inscritos
 
         Select Case Criterio
             Case "nombre"
-                Adaptador.FillByNombre(DSInscritos.inscritos, Parametro, Session("evento"))
+                Adaptador.FillByNombre(DSInscritos.inscritos, Parametro, CInt(Session("evento")))
 
             Case "cuota"
-                Adaptador.FillByCuota(DSInscritos.inscritos, Parametro, Session("evento"))
+                Adaptador.FillByCuota(DSInscritos.inscritos, Parametro, CInt(Session("evento")))
 
             Case "empresa"
-                Adaptador.FillByEmpresa(DSInscritos.inscritos, Session("evento"), Parametro)
+                Adaptador.FillByEmpresa(DSInscritos.inscritos, CInt(Session("evento")), Parametro)
 
             Case "contactado"
-                Adaptador.FillByContactado(DSInscritos.inscritos, Session("evento"), Parametro)
+                Adaptador.FillByContactado(DSInscritos.inscritos, CInt(Session("evento")), Parametro)
 
             Case "pagado"
-                Adaptador.FillByPagado(DSInscritos.inscritos, Parametro, Session("evento"))
+                Adaptador.FillByPagado(DSInscritos.inscritos, Parametro, CInt(Session("evento")))
 
             Case "confirmado"
-                Adaptador.FillByConfirmado(DSInscritos.inscritos, Session("evento"), Parametro)
+                Adaptador.FillByConfirmado(DSInscritos.inscritos, CInt(Session("evento")), Parametro)
 
             Case Else
-                Adaptador.FillByEvento(DSInscritos.inscritos, Session("evento"))
+                Adaptador.FillByEvento(DSInscritos.inscritos, CInt(Session("evento")))
 
         End Select
 
@@ -528,7 +528,7 @@ Public Class inscritos
     Protected Sub LimpiaAlojamiento()
         Dim DSHoteles As New DSHoteles
         Dim Adaptador As New beldaria.DSHotelesTableAdapters.habitacionesTableAdapter
-        Adaptador.FillByEvento(DSHoteles.habitaciones, Session("evento"))
+        Adaptador.FillByEvento(DSHoteles.habitaciones, CInt(Session("evento")))
         If DSHoteles.habitaciones.Rows.Count > 0 Then
             Dim Columna As New DataColumn("hotel_habitacion", Type.GetType("System.String"))
             DSHoteles.habitaciones.Columns.Add(Columna)
@@ -713,7 +713,7 @@ Public Class inscritos
             Dim DRHabitaciones As DropDownList = e.Row.FindControl("DREHabitacion")
             'si existe DRHabitacion lo llenamos y informamos el valor actual
             If Not DRHabitaciones Is Nothing Then
-                Adaptador.FillByEvento(DSHoteles.habitaciones, Session("evento"))
+                Adaptador.FillByEvento(DSHoteles.habitaciones, CInt(Session("evento")))
                 If DSHoteles.habitaciones.Rows.Count > 1 Then
                     Dim Columna As New DataColumn("hotel_habitacion", Type.GetType("System.String"))
                     DSHoteles.habitaciones.Columns.Add(Columna)

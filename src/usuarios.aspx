@@ -22,7 +22,8 @@
                 <asp:RequiredFieldValidator ID="RFVParametro" runat="server" ControlToValidate="TXTCriterios"
                     ErrorMessage="Escriba el texto a buscar" Text="*" ValidationGroup="busqueda" />
                 <ajaxToolkit:ValidatorCalloutExtender ID="RFVParametro_ValidatorCalloutExtender" runat="server" TargetControlID="RFVParametro" />
-                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" ValidationGroup="busqueda" />
+                <asp:ImageButton ID="BTNBuscar" runat="server" ImageUrl="~/Imagenes/botones/buscar.png" AlternateText="Buscar" ToolTip="Buscar" CausesValidation="false"
+                    OnClientClick="return Page_ClientValidate('busqueda');" />
                 <asp:ImageButton ID="BTNCBusqueda" runat="server" ImageUrl="~/Imagenes/botones/limpiar.png" AlternateText="Limpiar búsqueda" ToolTip="Limpiar búsqueda" />
             </ContentTemplate>
         </asp:UpdatePanel>
@@ -97,7 +98,8 @@
                         <ajaxToolkit:ValidatorCalloutExtender ID="RVClave_ValidatorCalloutExtender" runat="server" TargetControlID="RVClave" />
                         <asp:Button ID="BTNGenerar" runat="server" Text="Generar clave" /></p>
                     <p>Notas:<br /><asp:TextBox ID="TXTotas" runat="server" TextMode="MultiLine" Rows="3" Columns="60" /></p>
-                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar usuario" ToolTip="Guardar usuario" ValidationGroup="usuario" />
+                    <asp:ImageButton ID="BTNGuardar" runat="server" ImageUrl="~/Imagenes/botones/guardar.png" AlternateText="Guardar usuario" ToolTip="Guardar usuario" CausesValidation="false"
+                        OnClientClick="return Page_ClientValidate('usuario');" />
                 </asp:Panel>
             </ContentTemplate>
         </asp:UpdatePanel>

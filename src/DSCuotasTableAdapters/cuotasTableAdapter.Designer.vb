@@ -107,13 +107,9 @@ Namespace DSCuotasTableAdapters
             Return returnValue
         End Function
         
-        Public Overloads Overridable Function FillByEvento(ByVal dataTable As DSCuotas.cuotasDataTable, ByVal evento As Global.System.Nullable(Of Integer)) As Integer
+        Public Overloads Overridable Function FillByEvento(ByVal dataTable As DSCuotas.cuotasDataTable, ByVal evento As Integer) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            If (evento.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(evento.Value,Integer)
-            Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
-            End If
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(evento,Integer)
             dataTable.Clear
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
