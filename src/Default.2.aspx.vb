@@ -242,6 +242,7 @@ Partial Public Class inscritos1
         Dim Clave As String = GRDInscritos.DataKeys(row.RowIndex).Value
         Cargacuotas()
         Cargatipos()
+        LimpiaInscrito()
         CargaInscrito(Clave)
         LlenaGridAlojamiento()
         LimpiaAlojamiento()
@@ -367,7 +368,7 @@ Partial Public Class inscritos1
         Dim ds As New DSHoteles
         Dim ta As New DSHotelesTableAdapters.habitacionesTableAdapter
         ta.FillByEvento(ds.habitaciones, CInt(Session("evento")))
-        If ds.habitaciones.Rows.Count > 1 Then
+        If ds.habitaciones.Rows.Count > 0 Then
             Dim Col As System.Data.DataColumn = New DataColumn("hotel_habitacion", Type.GetType("System.String"))
             ds.habitaciones.Columns.Add(Col)
             Dim Valor As Integer = ds.habitaciones.Rows.Count
@@ -484,7 +485,7 @@ Partial Public Class inscritos1
             Dim DRHabitacion As DropDownList = DirectCast(e.Row.FindControl("DREHabitacion"), DropDownList)
             If DRHabitacion IsNot Nothing Then
                 ta.FillByEvento(ds.habitaciones, CInt(Session("evento")))
-                If ds.habitaciones.Rows.Count > 1 Then
+                If ds.habitaciones.Rows.Count > 0 Then
                     Dim Col As System.Data.DataColumn = New DataColumn("hotel_habitacion", Type.GetType("System.String"))
                     ds.habitaciones.Columns.Add(Col)
                     Dim Valor As Integer = ds.habitaciones.Rows.Count

@@ -42,7 +42,7 @@
                         Hora de inicio: <asp:TextBox ID="TXTHInicio" runat="server" />
                         <ajaxToolkit:MaskedEditExtender ID="TXTHInicio_MaskedEditExtender" runat="server" TargetControlID="TXTHInicio" Mask="99:99" MaskType="Time" />
                         <ajaxToolkit:MaskedEditValidator ID="MEVHInicio" runat="server" ControlToValidate="TXTHInicio" ControlExtender="TXTHInicio_MaskedEditExtender"
-                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" EnableClientScript="false" /></p>
+                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" /></p>
                     <p>Fecha de fin: <asp:TextBox ID="TXTFFin" runat="server" />
                         <ajaxToolkit:CalendarExtender ID="TXTFFin_CalendarExtender" runat="server" TargetControlID="TXTFFin" Format="dd/MM/yyyy" />
                         <asp:CompareValidator ID="CVFFin" runat="server" ControlToValidate="TXTFFin" Operator="DataTypeCheck"
@@ -50,7 +50,7 @@
                         <ajaxToolkit:ValidatorCalloutExtender ID="CVFFin_ValidatorCalloutExtender" runat="server" TargetControlID="CVFFin" />
                         Hora de fin: <asp:TextBox ID="TXTHFin" runat="server" />
                         <ajaxToolkit:MaskedEditValidator ID="MEVHFin" runat="server" ControlToValidate="TXTHFin" ControlExtender="TXTHFin_MaskedEditExtender"
-                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" EnableClientScript="false" />
+                            InvalidValueMessage="Hora no válida (hh:mm)" Text="*" ValidationGroup="evento" />
                         <ajaxToolkit:MaskedEditExtender ID="TXTHFin_MaskedEditExtender" runat="server" TargetControlID="TXTHFin" Mask="99:99" MaskType="Time" /></p>
                     <p><asp:CheckBox ID="CHKFinalizado" runat="server" Text="Finalizado" />
                         <ajaxToolkit:ToggleButtonExtender ID="CHKFinalizado_ToggleButtonExtender" runat="server" TargetControlID="CHKFinalizado" />

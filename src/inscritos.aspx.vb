@@ -339,6 +339,7 @@ Public Class inscritos
         Id = GRDInscritos.DataKeys(FilaRecord.RowIndex).Value
         Cargacuotas()
         Cargatipos()
+        LimpiaInscrito()
         CargaInscrito(Id)
         LlenaGridAlojamiento()
         LimpiaAlojamiento()
@@ -714,7 +715,7 @@ Public Class inscritos
             'si existe DRHabitacion lo llenamos y informamos el valor actual
             If Not DRHabitaciones Is Nothing Then
                 Adaptador.FillByEvento(DSHoteles.habitaciones, CInt(Session("evento")))
-                If DSHoteles.habitaciones.Rows.Count > 1 Then
+                If DSHoteles.habitaciones.Rows.Count > 0 Then
                     Dim Columna As New DataColumn("hotel_habitacion", Type.GetType("System.String"))
                     DSHoteles.habitaciones.Columns.Add(Columna)
                     Dim TotalHoteles As Integer
@@ -859,6 +860,13 @@ Public Class inscritos
         Dim Fila As Integer = 0
 
         Adaptador.FillByInscrito(DSViajes.viajes, CInt(TXTId.Value))
+        For Each Caja As TextBox In {TXTVCoste, TXTVKilometros, TXTVNotas, TXTVPeaje, TXTVBilletes, TXTVTotal}
+            Caja.Text = ""
+        Next
+        For Each Marca As CheckBox In {CHKVAavv, CHKVClientePasa, CHKVElije, CHKVEmitidos, CHKVEnviados, CHKPasaCliente}
+            Marca.Checked = False
+        Next
+        UPViajes.Update()
 
         If DSViajes.viajes.Rows.Count > 0 Then
             If Not DSViajes.viajes(Fila).IscostekNull Then TXTVCoste.Text = DSViajes.viajes(Fila).costek
@@ -873,7 +881,6 @@ Public Class inscritos
             CHKVEmitidos.Checked = DSViajes.viajes(Fila).emitidos
             CHKVEnviados.Checked = DSViajes.viajes(Fila).enviados
             CHKPasaCliente.Checked = DSViajes.viajes(Fila).enviado
-            UPViajes.Update()
         End If
 
     End Sub

@@ -7,8 +7,6 @@
 </head>
 <body>
     <form id="form1" runat="server">
-    <%-- Mono's forms authentication reads no defaultUrl: with no ReturnUrl in the query it takes this one, web.config's defaultUrl. --%>
-    <input type="hidden" name="ReturnUrl" value="Default.3.aspx" />
     <div>
         <h1>Acceso</h1>
         <p>Usuario (email): <asp:TextBox ID="TXTUsuario" runat="server" /></p>

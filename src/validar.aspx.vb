@@ -24,6 +24,11 @@ Public Class validar
                 TXTUsuario.Text, Now, _
                 Now.AddMinutes(30), False, "1")
                 Dim _container As String = FormsAuthentication.Encrypt(_userTicket)
+                ' Sin página pedida, cada rol va a su inicio: los coordinadores a default.aspx, el resto al defaultUrl.
+                If Request.QueryString("ReturnUrl") Is Nothing Then
+                    FormsAuthentication.SetAuthCookie(TXTUsuario.Text, False)
+                    Response.Redirect(If(Session("Rol") = 2, "default.aspx", "Default.3.aspx"))
+                End If
                 FormsAuthentication.RedirectFromLoginPage(TXTUsuario.Text, False)
 
 

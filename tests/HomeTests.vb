@@ -59,7 +59,8 @@ Public Class HomeTests
         Registrant(activo.Id, "nif", u.Nif)
         Registrant(acabado.Id, "nif", u.Nif)
         Registrant(ajeno.Id)
-        Dim b = Browser.LogIn(u.Mail, u.Clave, "default.aspx")
+        ' Logged in at the login page itself, with no page asked for: the coordinator lands on their home.
+        Dim b = Browser.LogIn(u.Mail, u.Clave, "validar.aspx")
         Assert.Equal("default.aspx", b.Path, ignoreCase:=True)
         Dim fila = b.Rows("GRDEventos", activo.Name).Single()
         Assert.Contains("Sede Norte", fila.TextContent)

@@ -142,6 +142,7 @@ Public Class RegistrantTests
         Assert.Equal("125,5", b.Value("TXTVTotal"))
         b.Type("TXTVPeaje", "10").Click("BTNVGuardar")
         Assert.Equal(Of Object)(130.5D, Row("SELECT total FROM viajes WHERE inscrito = @p0", r.Id)(0))
+        Assert.Equal(Of Object)("ida y vuelta", Row("SELECT notas FROM viajes WHERE inscrito = @p0", r.Id)(0)) ' saved twice, no tabs gained
         Assert.Equal(1, Count("viajes", "inscrito = @p0", r.Id))
 
         b.Click("BTNNViaje")
@@ -161,6 +162,29 @@ Public Class RegistrantTests
         Assert.Contains("Sevilla", b.Find("GRDtrayectos").TextContent)
         b.Command("GRDtrayectos", "Borrar", "Bilbao")
         Assert.Equal(0, Count("trallectos", "inscrito = @p0", r.Id))
+    End Sub
+
+    <Fact>
+    Public Sub PopupsShowOnlyTheChosenRegistrantAndAOneRoomStayIsEdited()
+        Dim ev = [Event](Client().Id, inicio:=#2031-03-10#, fin:=#2031-03-12#)
+        Dim hotel = Unique("Hotel")
+        Dim room = Insert("habitaciones", "tipo", "Doble", "hotel", Insert("hoteles", "hotel", hotel), "evento", ev.Id, "Precio", 50D, "capacidad", 2)
+        Dim eva = Registrant(ev.Id, "nombre", "Eva")
+        Dim luis = Registrant(ev.Id, "nombre", "Luis", "movil", "600111222")
+        Insert("viajes", "inscrito", luis.Id, "evento", ev.Id, "precio", 90D, "notas", "tren", "aavv", True)
+        Dim stay = Insert("alojamiento", "inscrito", eva.Id, "habitacion", room, "evento", ev.Id, "llegada", #2031-03-10#, "salida", #2031-03-12#, "total", 100D)
+        Dim b = OnEvent(ev).Click("BTNMInscritos").Click("BTNeditar", luis.Name).Click("BTNMostrarViaje")
+        Assert.Equal("600111222", b.Value("TXTMovil"))
+        Assert.Equal("tren", b.Value("TXTVNotas"))
+        ' Luis's values stay in the popups' boxes: Eva's edit and trip must not show them.
+        b.Click("BTNCerrarViajes").Click("BTNeditar", eva.Name)
+        Assert.Equal("", b.Value("TXTMovil"))
+        b.Click("BTNMostrarViaje")
+        Assert.Equal("", b.Value("TXTVNotas") & b.Value("TXTVBilletes"))
+        Assert.False(DirectCast(b.Find("CHKVAavv"), IHtmlInputElement).IsChecked)
+        b.Click("BTNCerrarViajes").Click("BTNMuestraAlojamiento").Command("GRAlojamiento", "Editar", hotel & "-Doble")
+        b.Type("TXTHESalida", "11/03/2031").Command("GRAlojamiento", "Guardar")
+        Assert.Equal(Of Object)(50D, Row("SELECT total FROM alojamiento WHERE Id = @p0", stay)(0))
     End Sub
 
     <Fact>

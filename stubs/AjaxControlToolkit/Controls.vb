@@ -141,18 +141,27 @@ Public Class ModalPopupExtender
     End Sub
 End Class
 
-' Valid when the box is empty or its text reads as a time (H:mm or H:mm:ss).
+' Valid when the box is empty or its text reads as a time (H:mm or H:mm:ss, 0:00 to 23:59:59). The same rule runs in the
+' browser, through ASP.NET's RegularExpressionValidatorEvaluateIsValid, so Page_ClientValidate stops a wrong time.
 Public Class MaskedEditValidator
     Inherits BaseValidator
+    Const Hora As String = "^\s*([01]?[0-9]|2[0-3]):[0-5][0-9](:[0-5][0-9])?\s*$"
     Public Property ControlExtender As String
     Public Property InvalidValueMessage As String
     Public Property IsValidEmpty As Boolean = True
 
     Protected Overrides Function EvaluateIsValid() As Boolean
         Dim texto As String = GetControlValidationValue(ControlToValidate).Trim()
-        Dim hora As DateTime
-        If texto = "" OrElse DateTime.TryParseExact(texto, {"H:mm", "H:mm:ss"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, hora) Then Return True
+        If texto = "" OrElse System.Text.RegularExpressions.Regex.IsMatch(texto, Hora) Then Return True
         If Not String.IsNullOrEmpty(InvalidValueMessage) Then ErrorMessage = InvalidValueMessage
         Return False
     End Function
+
+    Protected Overrides Sub AddAttributesToRender(ByVal writer As HtmlTextWriter)
+        MyBase.AddAttributesToRender(writer)
+        If RenderUplevel Then
+            ScriptManager.RegisterExpandoAttribute(Me, ClientID, "evaluationfunction", "RegularExpressionValidatorEvaluateIsValid", False)
+            ScriptManager.RegisterExpandoAttribute(Me, ClientID, "validationexpression", Hora, True)
+        End If
+    End Sub
 End Class
