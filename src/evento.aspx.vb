@@ -15,8 +15,10 @@ Public Class evento
         Else
             Finalizado.Visible = False
         End If
-        tacliente.FillById(dsClientes.clientes, dsEventos.eventos(0).cliente)
-        LBLCliente.Text = dsClientes.clientes(0).nombre
+        If Not dsEventos.eventos(0).IsclienteNull Then
+            tacliente.FillById(dsClientes.clientes, dsEventos.eventos(0).cliente)
+            LBLCliente.Text = dsClientes.clientes(0).nombre
+        End If
         If Not dsEventos.eventos(0).IsimagenNull Then
             IMGEvento.ImageUrl = "~/Imagenes/logo_eventos/" & dsEventos.eventos(0).imagen
             FUImagen.Enabled = False
@@ -153,6 +155,7 @@ Public Class evento
             DRCliente.DataTextField = "nombre"
             DRCliente.DataValueField = "Id"
             DRCliente.DataBind()
+            DRCliente.Items.Insert(0, New ListItem("", "0"))
         Catch
 
         End Try

@@ -15,8 +15,10 @@ Public Class evento1
             Finalizado.Visible = False
         End If
 
-        cliente.FillById(dsclientes.clientes, dseventos.eventos(0).cliente)
-        LBLCliente.Text = dsclientes.clientes(0).nombre
+        If Not dseventos.eventos(0).IsclienteNull Then
+            cliente.FillById(dsclientes.clientes, dseventos.eventos(0).cliente)
+            LBLCliente.Text = dsclientes.clientes(0).nombre
+        End If
 
         If Not dseventos.eventos(0).IsimagenNull Then
             IMGEvento.ImageUrl = "~/Imagenes/logo_eventos/" & dseventos.eventos(0).imagen
@@ -84,6 +86,7 @@ Public Class evento1
         DRCliente.DataTextField = "nombre"
         DRCliente.DataValueField = "Id"
         DRCliente.DataBind()
+        DRCliente.Items.Insert(0, New ListItem("", "0"))
     End Sub
 
 
