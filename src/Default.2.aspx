@@ -11,6 +11,7 @@
             <asp:ListItem Value="cuota">Cuota</asp:ListItem>
             <asp:ListItem Value="empresa">Empresa</asp:ListItem>
             <asp:ListItem Value="contactado">Contactado</asp:ListItem>
+            <asp:ListItem Value="pagado">Pagado</asp:ListItem>
             <asp:ListItem Value="confirmado">Confirmado</asp:ListItem>
         </asp:DropDownList>
         <asp:UpdatePanel ID="UPBusqueda" runat="server" UpdateMode="Conditional">

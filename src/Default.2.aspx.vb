@@ -92,6 +92,8 @@ Partial Public Class inscritos1
                 Ta.FillByContactado(Ds.inscritos, CInt(Session("evento")), Parametro)
             Case "confirmado"
                 Ta.FillByConfirmado(Ds.inscritos, CInt(Session("evento")), Parametro)
+            Case "pagado"
+                Ta.FillByPagado(Ds.inscritos, Parametro, CInt(Session("evento")))
             Case Else
                 Ta.FillByEvento(Ds.inscritos, CInt(Session("evento")))
         End Select
@@ -149,6 +151,9 @@ Partial Public Class inscritos1
         UPBusqueda.Update()
     End Sub
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' La búsqueda activa se guarda en el ViewState y sigue en cada postback.
+        Criterio = ViewState("Criterio")
+        Parametro = ViewState("Parametro")
         If Not IsPostBack Then
             Llenagrid()
             Busqueda("nombre")
@@ -160,6 +165,8 @@ Partial Public Class inscritos1
     Protected Sub BTNCBusqueda_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles BTNCBusqueda.Click
         Parametro = ""
         Criterio = ""
+        ViewState("Criterio") = Criterio
+        ViewState("Parametro") = Parametro
         Llenagrid()
         UPGrid.Update()
     End Sub
@@ -177,7 +184,7 @@ Partial Public Class inscritos1
             Case "contactado"
                 Parametro = CHKBContactado.Checked
             Case "pagado"
- 
+                Parametro = True
             Case "confirmado"
                 Parametro = CHKBConfirmado.Checked
  
@@ -185,6 +192,8 @@ Partial Public Class inscritos1
                 Parametro = ""
                 Criterio = ""
         End Select
+        ViewState("Criterio") = Criterio
+        ViewState("Parametro") = Parametro
         Llenagrid(Criterio, Parametro)
     End Sub
     Protected Sub GRDInscritos_RowDataBound(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewRowEventArgs) Handles GRDInscritos.RowDataBound
@@ -331,23 +340,28 @@ Partial Public Class inscritos1
         ds.inscritos(fila).tratamiento = DRTratamiento.SelectedValue
         ds.inscritos(fila).tipo_usu = DRTipo.SelectedValue
  
-        If TXTApellidos.Text <> "" Then ds.inscritos(fila).apellidos = TXTApellidos.Text
-        If TXTCargo.Text <> "" Then ds.inscritos(fila).cargo = TXTCargo.Text
-        If TXTCp.Text <> "" Then ds.inscritos(fila).cp = TXTCp.Text
-        If TXTDireccion.Text <> "" Then ds.inscritos(fila).direccion = TXTDireccion.Text
-        If TXTECp.Text <> "" Then ds.inscritos(fila).Ecp = TXTECp.Text
-        If TXTEDireccion.Text <> "" Then ds.inscritos(fila).Edireccion = TXTEDireccion.Text
-        If TXTEmail.Text <> "" Then ds.inscritos(fila).mail = TXTEmail.Text
-        If TXTEmpresa.Text <> "" Then ds.inscritos(fila).empresa = TXTEmpresa.Text
-        If TXTEPoblacion.Text <> "" Then ds.inscritos(fila).Epoblacion = TXTEPoblacion.Text
-        If TXTEProvincia.Text <> "" Then ds.inscritos(fila).Eprovincia = TXTEProvincia.Text
-        If TXTFijo.Text <> "" Then ds.inscritos(fila).telefono = TXTFijo.Text
-        If TXTMovil.Text <> "" Then ds.inscritos(fila).movil = TXTMovil.Text
-        If TXTNombre.Text <> "" Then ds.inscritos(fila).nombre = TXTNombre.Text
-        If TXTNotas.Text <> "" Then ds.inscritos(fila).notas = TXTNotas.Text
-        If TXTPoblacion.Text <> "" Then ds.inscritos(fila).poblacion = TXTPoblacion.Text
-        If TXTProvincia.Text <> "" Then ds.inscritos(fila).provincia = TXTProvincia.Text
+        If TXTApellidos.Text <> "" Then ds.inscritos(fila).apellidos = TXTApellidos.Text Else ds.inscritos(fila)("apellidos") = DBNull.Value
+        If TXTCargo.Text <> "" Then ds.inscritos(fila).cargo = TXTCargo.Text Else ds.inscritos(fila)("cargo") = DBNull.Value
+        If TXTCp.Text <> "" Then ds.inscritos(fila).cp = TXTCp.Text Else ds.inscritos(fila)("cp") = DBNull.Value
+        If TXTDireccion.Text <> "" Then ds.inscritos(fila).direccion = TXTDireccion.Text Else ds.inscritos(fila)("direccion") = DBNull.Value
+        If TXTECp.Text <> "" Then ds.inscritos(fila).Ecp = TXTECp.Text Else ds.inscritos(fila)("Ecp") = DBNull.Value
+        If TXTEDireccion.Text <> "" Then ds.inscritos(fila).Edireccion = TXTEDireccion.Text Else ds.inscritos(fila)("Edireccion") = DBNull.Value
+        If TXTEmail.Text <> "" Then ds.inscritos(fila).mail = TXTEmail.Text Else ds.inscritos(fila)("mail") = DBNull.Value
+        If TXTEmpresa.Text <> "" Then ds.inscritos(fila).empresa = TXTEmpresa.Text Else ds.inscritos(fila)("empresa") = DBNull.Value
+        If TXTEPoblacion.Text <> "" Then ds.inscritos(fila).Epoblacion = TXTEPoblacion.Text Else ds.inscritos(fila)("Epoblacion") = DBNull.Value
+        If TXTEProvincia.Text <> "" Then ds.inscritos(fila).Eprovincia = TXTEProvincia.Text Else ds.inscritos(fila)("Eprovincia") = DBNull.Value
+        If TXTFijo.Text <> "" Then ds.inscritos(fila).telefono = TXTFijo.Text Else ds.inscritos(fila)("telefono") = DBNull.Value
+        If TXTMovil.Text <> "" Then ds.inscritos(fila).movil = TXTMovil.Text Else ds.inscritos(fila)("movil") = DBNull.Value
+        If TXTNombre.Text <> "" Then ds.inscritos(fila).nombre = TXTNombre.Text Else ds.inscritos(fila)("nombre") = DBNull.Value
+        If TXTNotas.Text <> "" Then ds.inscritos(fila).notas = TXTNotas.Text Else ds.inscritos(fila)("notas") = DBNull.Value
+        If TXTPoblacion.Text <> "" Then ds.inscritos(fila).poblacion = TXTPoblacion.Text Else ds.inscritos(fila)("poblacion") = DBNull.Value
+        If TXTProvincia.Text <> "" Then ds.inscritos(fila).provincia = TXTProvincia.Text Else ds.inscritos(fila)("provincia") = DBNull.Value
+        ' Un inscrito nuevo toma el Id que le ha dado la base de datos.
+        Dim nuevo As Boolean = (ds.inscritos(fila).RowState = DataRowState.Added)
+        ta.Connection.Open()
         ta.Update(ds.inscritos)
+        If nuevo Then TXTId.Value = CStr(New SqlCommand("SELECT @@IDENTITY", ta.Connection).ExecuteScalar())
+        ta.Connection.Close()
         UPInscrito.Update()
         Llenagrid(Criterio, Parametro)
         UPGrid.Update()

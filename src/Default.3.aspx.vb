@@ -3,6 +3,12 @@ Public Partial Class _Default
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        ' Under late binding a missing role compares as not equal to 1, so it also redirects
+        ' to the login page, on the first load and on every postback, and nothing else runs.
+        If Session("Rol") <> 1 Then
+            System.Web.Security.FormsAuthentication.RedirectToLoginPage()
+            Response.End()
+        End If
         ' Fill and bind only on the first load; on postback the items come from view state, so the
         ' selection events still see the bound Ids.
         If Not IsPostBack Then
@@ -10,11 +16,6 @@ Public Partial Class _Default
             Dim clta As New DSClientesTableAdapters.clientesTableAdapter
             Dim dsev As New DSEventos
             Dim evta As New DSEventosTableAdapters.eventosTableAdapter
-            ' Under late binding a missing role compares as not equal to 1, so it also redirects
-            ' to the login page.
-            If Session("Rol") <> 1 Then
-                System.Web.Security.FormsAuthentication.RedirectToLoginPage()
-            End If
             clta.Fill(dscl.clientes)
 
             CMBClientes.DataSource = dscl.clientes

@@ -14,6 +14,7 @@ Public Class _default1
         ' Only role 2 is let through to this page.
         If Session("Rol") <> 2 Then
             System.Web.Security.FormsAuthentication.RedirectToLoginPage()
+            Response.End()
         End If
 
         adpInscritos.FillByNif(dtInscritos.inscritos, Session("NIF"))

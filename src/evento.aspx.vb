@@ -192,6 +192,11 @@ Public Class evento
             If String.IsNullOrEmpty(archivo) Then
                 Exit Sub
             End If
+            ' Solo imágenes, y con el Id del evento delante, para que dos eventos no se pisen el archivo.
+            If Not {".jpg", ".jpeg", ".png", ".gif"}.Contains(System.IO.Path.GetExtension(archivo).ToLower()) Then
+                Exit Sub
+            End If
+            archivo = CInt(Session("evento")) & "_" & archivo
             Dim destino As String = System.IO.Path.GetFullPath(System.IO.Path.Combine(ruta, archivo))
             Dim carpeta As String = System.IO.Path.GetFullPath(ruta).TrimEnd(System.IO.Path.DirectorySeparatorChar, System.IO.Path.AltDirectorySeparatorChar)
             If Not String.Equals(System.IO.Path.GetDirectoryName(destino), carpeta, StringComparison.OrdinalIgnoreCase) Then
@@ -204,7 +209,8 @@ Public Class evento
             funciones.escala(ruta, archivo, 950, 100)
 
         Catch
-
+            ' El fallo llega al control de subida, que así lo muestra.
+            Throw
         End Try
     End Sub
 
@@ -352,7 +358,12 @@ Public Class evento
         dsEventos.eventos(Fila).finalizado = CHKFinalizado.Checked
         dsEventos.eventos(Fila).bloqueada = CHKBloqueada.Checked
 
+        ' Un evento nuevo toma el Id que le ha dado la base de datos.
+        Dim nuevo As Boolean = (dsEventos.eventos(Fila).RowState = DataRowState.Added)
+        Tableventos.Connection.Open()
         Tableventos.Update(dsEventos.eventos)
+        If nuevo Then Session("evento") = CStr(New SqlClient.SqlCommand("SELECT @@IDENTITY", Tableventos.Connection).ExecuteScalar())
+        Tableventos.Connection.Close()
         LimpiaCampos()
         CargaEvento(CType(Session("evento"), Integer))
         Modal_Popup.Hide()
@@ -367,7 +378,7 @@ Public Class evento
         TA.FillById(ds.eventos, CType(Session("evento"), Integer))
         If Not ds.eventos(0).IsimagenNull Then
             IMGEvento.ImageUrl = "~/Imagenes/CabeceraEventos.jpg"
-            ds.eventos(0).imagen = Nothing
+            ds.eventos(0).SetimagenNull()
             TA.Update(ds.eventos)
             FUImagen.Enabled = True
         End If

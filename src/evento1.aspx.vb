@@ -108,6 +108,9 @@ Public Class evento1
         Dim dsevento As New DSEventos
         Dim evento As New DSEventosTableAdapters.eventosTableAdapter
         Dim _imagen As String = System.IO.Path.GetFileName(e.filename)
+        ' Solo imágenes, y con el Id del evento delante, para que dos eventos no se pisen el archivo.
+        If Not {".jpg", ".jpeg", ".png", ".gif"}.Contains(System.IO.Path.GetExtension(_imagen).ToLower()) Then Exit Sub
+        _imagen = CInt(Session("evento")) & "_" & _imagen
         FUImagen.SaveAs(ruta & _imagen)
 
         evento.FillById(dsevento.eventos, Session("evento"))
@@ -166,7 +169,12 @@ Public Class evento1
         dseventos.eventos(fila_evento).finalizado = CHKFinalizado.Checked
         dseventos.eventos(fila_evento).bloqueada = CHKBloqueada.Checked
 
+        ' Un evento nuevo toma el Id que le ha dado la base de datos.
+        Dim nuevo As Boolean = (dseventos.eventos(fila_evento).RowState = DataRowState.Added)
+        evento.Connection.Open()
         evento.Update(dseventos.eventos)
+        If nuevo Then Session("evento") = CStr(New SqlClient.SqlCommand("SELECT @@IDENTITY", evento.Connection).ExecuteScalar())
+        evento.Connection.Close()
 
         LimpiaCampos()
         CargaEvento(Session("evento"))
@@ -180,7 +188,7 @@ Public Class evento1
         evento.FillById(dseventos.eventos, Session("evento"))
         If Not dseventos.eventos(0).IsimagenNull Then
             IMGEvento.ImageUrl = "~/Imagenes/CabeceraEventos.jpg"
-            dseventos.eventos(0).imagen = Nothing
+            dseventos.eventos(0).SetimagenNull()
             evento.Update(dseventos.eventos)
 
             FUImagen.Enabled = True

@@ -135,6 +135,8 @@ Public Class hoteles
         If dshotel.habitaciones.Rows.Count > 0 Then
             Me.GRDEHabitaciones.DataSource = dshotel.habitaciones
             Me.GRDEHabitaciones.DataBind()
+        Else
+            Me.llenarGridHabitaciones(Clave)
         End If
 
         Dim dseventos As New DSEventos()
@@ -210,42 +212,71 @@ Public Class hoteles
 
         If Me.TXTCargo.Text <> "" Then
             dshotel.hoteles(contador).cargo = Me.TXTCargo.Text
+        Else
+            dshotel.hoteles(contador)("cargo") = DBNull.Value
         End If
         If Me.TXTContacto.Text <> "" Then
             dshotel.hoteles(contador).contacto = Me.TXTContacto.Text
+        Else
+            dshotel.hoteles(contador)("contacto") = DBNull.Value
         End If
         If Me.TXTCp.Text <> "" Then
             dshotel.hoteles(contador).cp = Me.TXTCp.Text
+        Else
+            dshotel.hoteles(contador)("cp") = DBNull.Value
         End If
         If Me.TXTDireccion.Text <> "" Then
             dshotel.hoteles(contador).direccion = Me.TXTDireccion.Text
+        Else
+            dshotel.hoteles(contador)("direccion") = DBNull.Value
         End If
         If Me.TXTHotel.Text <> "" Then
             dshotel.hoteles(contador).hotel = Me.TXTHotel.Text
+        Else
+            dshotel.hoteles(contador)("hotel") = DBNull.Value
         End If
         If Me.TXTMail.Text <> "" Then
             dshotel.hoteles(contador).email = Me.TXTMail.Text
+        Else
+            dshotel.hoteles(contador)("email") = DBNull.Value
         End If
         If Me.TXTMovil.Text <> "" Then
             dshotel.hoteles(contador).telefono2 = Me.TXTMovil.Text
+        Else
+            dshotel.hoteles(contador)("telefono2") = DBNull.Value
         End If
         If Me.TXTotas.Text <> "" Then
             dshotel.hoteles(contador).notas = Me.TXTotas.Text
+        Else
+            dshotel.hoteles(contador)("notas") = DBNull.Value
         End If
         If Me.TXTPoblacion.Text <> "" Then
             dshotel.hoteles(contador).poblacion = Me.TXTPoblacion.Text
+        Else
+            dshotel.hoteles(contador)("poblacion") = DBNull.Value
         End If
         If Me.TXTProbincia.Text <> "" Then
             dshotel.hoteles(contador).provincia = Me.TXTProbincia.Text
+        Else
+            dshotel.hoteles(contador)("provincia") = DBNull.Value
         End If
         If Me.TXTTelefono.Text <> "" Then
             dshotel.hoteles(contador).telefono = Me.TXTTelefono.Text
+        Else
+            dshotel.hoteles(contador)("telefono") = DBNull.Value
         End If
         If Me.TXTWeb.Text <> "" Then
             dshotel.hoteles(contador).web = Me.TXTWeb.Text
+        Else
+            dshotel.hoteles(contador)("web") = DBNull.Value
         End If
         dshotel.hoteles(contador).estrellas = Me.RCategoria.CurrentRating
+        ' Un hotel nuevo toma el Id que le ha dado la base de datos.
+        Dim nuevo As Boolean = (dshotel.hoteles(contador).RowState = DataRowState.Added)
+        adhoteles.Connection.Open()
         adhoteles.Update(dshotel.hoteles)
+        If nuevo Then Me.TXTId.Value = CStr(New SqlClient.SqlCommand("SELECT @@IDENTITY", adhoteles.Connection).ExecuteScalar())
+        adhoteles.Connection.Close()
         Me.UPHoteles.Update()
         adhoteles.Fill(dshotel.hoteles)
         Me.GRDHoteles.DataSource = dshotel.hoteles

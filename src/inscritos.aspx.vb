@@ -233,6 +233,8 @@ Public Class inscritos
     Protected Sub BTNCBusqueda_Click(sender As Object, e As System.Web.UI.ImageClickEventArgs) Handles BTNCBusqueda.Click
         Parametro = ""
         Criterio = ""
+        ViewState("Criterio") = Criterio
+        ViewState("Parametro") = Parametro
         Llenagrid()
         UPGrid.Update()
     End Sub
@@ -257,7 +259,8 @@ Public Class inscritos
                 Parametro = ""
                 Criterio = ""
         End Select
-
+        ViewState("Criterio") = Criterio
+        ViewState("Parametro") = Parametro
         Llenagrid(Criterio, Parametro)
 
     End Sub
@@ -478,39 +481,44 @@ Public Class inscritos
             'tipo asistente
             DSInscritos.inscritos(Fila).tipo_usu = DRTipo.SelectedValue
             'apellidos
-            If TXTApellidos.Text <> "" Then DSInscritos.inscritos(Fila).apellidos = TXTApellidos.Text
+            If TXTApellidos.Text <> "" Then DSInscritos.inscritos(Fila).apellidos = TXTApellidos.Text Else DSInscritos.inscritos(Fila)("apellidos") = DBNull.Value
             'cargo 
-            If TXTCargo.Text <> "" Then DSInscritos.inscritos(Fila).cargo = TXTCargo.Text
+            If TXTCargo.Text <> "" Then DSInscritos.inscritos(Fila).cargo = TXTCargo.Text Else DSInscritos.inscritos(Fila)("cargo") = DBNull.Value
             'postal
-            If TXTCp.Text <> "" Then DSInscritos.inscritos(Fila).cp = TXTCp.Text
+            If TXTCp.Text <> "" Then DSInscritos.inscritos(Fila).cp = TXTCp.Text Else DSInscritos.inscritos(Fila)("cp") = DBNull.Value
             'direccion
-            If TXTDireccion.Text <> "" Then DSInscritos.inscritos(Fila).direccion = TXTDireccion.Text
+            If TXTDireccion.Text <> "" Then DSInscritos.inscritos(Fila).direccion = TXTDireccion.Text Else DSInscritos.inscritos(Fila)("direccion") = DBNull.Value
             'postar empresa
-            If TXTECp.Text <> "" Then DSInscritos.inscritos(Fila).Ecp = TXTECp.Text
+            If TXTECp.Text <> "" Then DSInscritos.inscritos(Fila).Ecp = TXTECp.Text Else DSInscritos.inscritos(Fila)("Ecp") = DBNull.Value
             'direccion empresa
-            If TXTEDireccion.Text <> "" Then DSInscritos.inscritos(Fila).Edireccion = TXTEDireccion.Text
+            If TXTEDireccion.Text <> "" Then DSInscritos.inscritos(Fila).Edireccion = TXTEDireccion.Text Else DSInscritos.inscritos(Fila)("Edireccion") = DBNull.Value
             'mail
-            If TXTEmail.Text <> "" Then DSInscritos.inscritos(Fila).mail = TXTEmail.Text
+            If TXTEmail.Text <> "" Then DSInscritos.inscritos(Fila).mail = TXTEmail.Text Else DSInscritos.inscritos(Fila)("mail") = DBNull.Value
             'empresa
-            If TXTEmpresa.Text <> "" Then DSInscritos.inscritos(Fila).empresa = TXTEmpresa.Text
+            If TXTEmpresa.Text <> "" Then DSInscritos.inscritos(Fila).empresa = TXTEmpresa.Text Else DSInscritos.inscritos(Fila)("empresa") = DBNull.Value
             'poblacion de empresa
-            If TXTEPoblacion.Text <> "" Then DSInscritos.inscritos(Fila).Epoblacion = TXTEPoblacion.Text
+            If TXTEPoblacion.Text <> "" Then DSInscritos.inscritos(Fila).Epoblacion = TXTEPoblacion.Text Else DSInscritos.inscritos(Fila)("Epoblacion") = DBNull.Value
             'provincia de la empresa
-            If TXTEProvincia.Text <> "" Then DSInscritos.inscritos(Fila).Eprovincia = TXTEProvincia.Text
+            If TXTEProvincia.Text <> "" Then DSInscritos.inscritos(Fila).Eprovincia = TXTEProvincia.Text Else DSInscritos.inscritos(Fila)("Eprovincia") = DBNull.Value
             'telefono fijo
-            If TXTFijo.Text <> "" Then DSInscritos.inscritos(Fila).telefono = TXTFijo.Text
+            If TXTFijo.Text <> "" Then DSInscritos.inscritos(Fila).telefono = TXTFijo.Text Else DSInscritos.inscritos(Fila)("telefono") = DBNull.Value
             'telefono movil
-            If TXTMovil.Text <> "" Then DSInscritos.inscritos(Fila).movil = TXTMovil.Text
+            If TXTMovil.Text <> "" Then DSInscritos.inscritos(Fila).movil = TXTMovil.Text Else DSInscritos.inscritos(Fila)("movil") = DBNull.Value
             'nombre
-            If TXTNombre.Text <> "" Then DSInscritos.inscritos(Fila).nombre = TXTNombre.Text
+            If TXTNombre.Text <> "" Then DSInscritos.inscritos(Fila).nombre = TXTNombre.Text Else DSInscritos.inscritos(Fila)("nombre") = DBNull.Value
             'notas
-            If TXTNotas.Text <> "" Then DSInscritos.inscritos(Fila).notas = TXTNotas.Text
+            If TXTNotas.Text <> "" Then DSInscritos.inscritos(Fila).notas = TXTNotas.Text Else DSInscritos.inscritos(Fila)("notas") = DBNull.Value
             'poblacion
-            If TXTPoblacion.Text <> "" Then DSInscritos.inscritos(Fila).poblacion = TXTPoblacion.Text
+            If TXTPoblacion.Text <> "" Then DSInscritos.inscritos(Fila).poblacion = TXTPoblacion.Text Else DSInscritos.inscritos(Fila)("poblacion") = DBNull.Value
             'provincia
-            If TXTProvincia.Text <> "" Then DSInscritos.inscritos(Fila).provincia = TXTProvincia.Text
+            If TXTProvincia.Text <> "" Then DSInscritos.inscritos(Fila).provincia = TXTProvincia.Text Else DSInscritos.inscritos(Fila)("provincia") = DBNull.Value
 
+            ' Un inscrito nuevo toma el Id que le ha dado la base de datos.
+            Dim nuevo As Boolean = (DSInscritos.inscritos(Fila).RowState = DataRowState.Added)
+            Adaptador.Connection.Open()
             Adaptador.Update(DSInscritos.inscritos)
+            If nuevo Then TXTId.Value = CStr(New SqlCommand("SELECT @@IDENTITY", Adaptador.Connection).ExecuteScalar())
+            Adaptador.Connection.Close()
             UPInscrito.Update()
             Llenagrid(Criterio, Parametro)
             UPGrid.Update()
@@ -1091,7 +1099,9 @@ Public Class inscritos
 
 #Region "Page_Load"
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-
+        ' La búsqueda activa se guarda en el ViewState y sigue en cada postback.
+        Criterio = ViewState("Criterio")
+        Parametro = ViewState("Parametro")
         If Not IsPostBack Then
             Llenagrid()
             Busqueda("nombre")

@@ -16,8 +16,8 @@ Public Class tipos_usu
 
             'le asginamos al gridview el origen de datos
             Me.GRDTipos.DataSource = DS.tipos
-            ' DTTipos is saved only on the first load, and sorting works from this ViewState copy
-            ' instead of reading the database again.
+            ' Sorting works from the ViewState copy in DTTipos, which every change to the types
+            ' saves again, instead of reading the database again.
             Me.GRDTipos.DataBind()
         End If
 
@@ -79,6 +79,8 @@ Public Class tipos_usu
 
             'nos traemos los datos  de la tabla con los datos actualizados
             TA.Fill(DS.tipos)
+            Me.DTTipos = DS.tipos
+            Me.ViewState("SortExpression") = Nothing
 
             'le asginamos  al gridview el origen de datos
             'y llamamos al método databind para que rellene el gridview
@@ -96,6 +98,9 @@ Public Class tipos_usu
         ' EditIndex is set before binding so that this row is rendered with its edit template.
         Me.GRDTipos.EditIndex = e.NewEditIndex
         TA.Fill(DS.tipos)
+        ' The rows keep the order of the sort in force (rebinding in the stored order clears it), so the
+        ' edited row is the one clicked.
+        If Me.ViewState("SortExpression") IsNot Nothing Then DS.tipos.DefaultView.Sort = Me.ViewState("SortExpression") & " " & Me.ViewState("SortDirection")
 
         Me.GRDTipos.DataSource = DS.tipos
         ' FooterRow only exists after DataBind, so the footer is hidden after binding, which keeps
@@ -126,6 +131,8 @@ Public Class tipos_usu
         End If
         'obtenemos los datos de la base y le pasamos el dataset para que rellene
         TA.Fill(DS.tipos)
+        Me.DTTipos = DS.tipos
+        Me.ViewState("SortExpression") = Nothing
         'le asginamos al gridview el origen de datos
         Me.GRDTipos.DataSource = DS.tipos
         Me.GRDTipos.DataBind()
@@ -220,6 +227,8 @@ Public Class tipos_usu
             Me.GRDTipos.EditIndex = -1
             'obtenemos los datos de la base y le pasamos el dataset para que rellene
             TA.Fill(DS.tipos)
+            Me.DTTipos = DS.tipos
+            Me.ViewState("SortExpression") = Nothing
             'le asginamos al gridview el origen de datos
             Me.GRDTipos.DataSource = DS.tipos
             Me.GRDTipos.DataBind()
@@ -235,6 +244,7 @@ Public Class tipos_usu
 
         ' Enlazamos con los datos
         TA.Fill(DS.tipos)
+        Me.ViewState("SortExpression") = Nothing
         'le asginamos al gridview el origen de datos
         Me.GRDTipos.DataSource = DS.tipos
         ' EditIndex -1 is set before binding so that every row comes back in display mode.

@@ -96,6 +96,9 @@ Partial Public Class usuarios
 #Region "Eventos page"
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' La búsqueda activa se guarda en el ViewState y sigue en cada postback.
+        criterio = ViewState("criterio")
+        parametro = ViewState("parametro")
         If Not IsPostBack Then
 
             llenarGridusuarios()
@@ -150,6 +153,8 @@ Partial Public Class usuarios
             criterio = DRBusqueda.SelectedValue
             parametro = TXTCriterios.Text
         End If
+        ViewState("criterio") = criterio
+        ViewState("parametro") = parametro
 
         UPGrid.Update()
     End Sub
@@ -157,6 +162,8 @@ Partial Public Class usuarios
     Protected Sub BTNCBusqueda_Click(sender As Object, e As ImageClickEventArgs) Handles BTNCBusqueda.Click
         parametro = ""
         criterio = ""
+        ViewState("criterio") = criterio
+        ViewState("parametro") = parametro
         llenarGridusuarios()
         UPGrid.Update()
     End Sub
@@ -225,43 +232,63 @@ Partial Public Class usuarios
 
         If Not TXTApellidos.Text = "" Then
             DSU.usuarios(0).apellidos = TXTApellidos.Text
+        Else
+            DSU.usuarios(0)("apellidos") = DBNull.Value
         End If
 
         If Not TXTArea.Text = "" Then
             DSU.usuarios(0).area = TXTArea.Text
+        Else
+            DSU.usuarios(0)("area") = DBNull.Value
         End If
 
         If Not TXTDireccion.Text = "" Then
             DSU.usuarios(0).direccion = TXTDireccion.Text
+        Else
+            DSU.usuarios(0)("direccion") = DBNull.Value
         End If
 
         If Not TXTCp.Text = "" Then
             DSU.usuarios(0).cp = TXTCp.Text
+        Else
+            DSU.usuarios(0)("cp") = DBNull.Value
         End If
 
         If Not TXTMovil.Text = "" Then
             DSU.usuarios(0).movil = TXTMovil.Text
+        Else
+            DSU.usuarios(0)("movil") = DBNull.Value
         End If
 
         If Not TXTNombre.Text = "" Then
             DSU.usuarios(0).nombre = TXTNombre.Text
+        Else
+            DSU.usuarios(0)("nombre") = DBNull.Value
         End If
 
         If Not TXTotas.Text = "" Then
             DSU.usuarios(0).notas = TXTotas.Text
+        Else
+            DSU.usuarios(0)("notas") = DBNull.Value
         End If
 
 
         If Not TXTPoblacion.Text = "" Then
             DSU.usuarios(0).poblacion = TXTPoblacion.Text
+        Else
+            DSU.usuarios(0)("poblacion") = DBNull.Value
         End If
 
         If Not TXTProbincia.Text = "" Then
             DSU.usuarios(0).provincia = TXTProbincia.Text
+        Else
+            DSU.usuarios(0)("provincia") = DBNull.Value
         End If
 
         If Not TXTTelefono.Text = "" Then
             DSU.usuarios(0).telefono = TXTTelefono.Text
+        Else
+            DSU.usuarios(0)("telefono") = DBNull.Value
         End If
         DSU.usuarios(0).tipo = DRTipo.SelectedValue
         TAU.Update(DSU.usuarios)
@@ -279,8 +306,10 @@ Partial Public Class usuarios
         Dim ClaveBorra As String = GRDUsuarios.DataKeys(TheRow.RowIndex).Value
         If Not TheRow Is Nothing Then
             TAU.FillById(DSU.usuarios, ClaveBorra)
-            DSU.usuarios(0).Delete()
-            TAU.Update(DSU.usuarios)
+            If DSU.usuarios.Rows.Count > 0 Then
+                DSU.usuarios(0).Delete()
+                TAU.Update(DSU.usuarios)
+            End If
             llenarGridusuarios(criterio, parametro)
         End If
     End Sub

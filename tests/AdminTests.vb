@@ -11,22 +11,29 @@ Public Class AdminTests
     <Fact>
     Public Sub HotelsAndTheirRoomsAreAddedEditedAndDeleted()
         Dim ev = [Event](Client().Id), otro = [Event](Client().Id)
+        Dim vacio = Unique("Hotel")
+        Insert("hoteles", "hotel", vacio)
+        ' The last hotel is gone, so the next one's Id is not the last one's plus one.
+        Query("DELETE FROM hoteles WHERE Id = @p0", Insert("hoteles", "hotel", Unique("Hotel")))
         Dim b = Admin().Open("hoteles.aspx").Click("BTNNuevo_hotel")
         Assert.True(b.Shown("Panel_Popup"))
         Dim name = Unique("Hotel")
         b.Type("TXTHotel", name).Choose("RCategoria", "4").Type("TXTPoblacion", "Bilbao").Click("BTNGuardar")
+        b.Type("TXTWeb", "hotel.es").Click("BTNGuardar")
         Dim h = Row("SELECT * FROM hoteles WHERE hotel = @p0", name)
         Assert.Equal(Of Object)(4, h("estrellas"))
         Assert.Equal(Of Object)("Bilbao", h("poblacion"))
+        Assert.Equal(Of Object)("hotel.es", h("web"))
         Assert.Contains(name, b.Find("GRDHoteles").TextContent)
 
         b.Click("BTNeditar", name)
         Assert.Equal(name, b.Value("TXTHotel"))
         Assert.True(b.Doc.QuerySelectorAll("input[type=radio][checked]").Any(Function(r) r.GetAttribute("value") = "4"))
-        b.Choose("RCategoria", "5").Type("TXTTelefono", "944000000").Click("BTNGuardar")
+        b.Choose("RCategoria", "5").Type("TXTTelefono", "944000000").Type("TXTPoblacion", "").Click("BTNGuardar")
         h = Row("SELECT * FROM hoteles WHERE Id = @p0", h("Id"))
         Assert.Equal(Of Object)(5, h("estrellas"))
         Assert.Equal(Of Object)("944000000", h("telefono"))
+        Assert.Equal(Of Object)(DBNull.Value, h("poblacion"))
         Assert.Equal(1, Count("hoteles", "hotel = @p0", name))
 
         b.Type("TXTNTipo", "Doble").Type("TXTNCapacidad", "2").Type("TXTNPrecio", "75").Choose("DRNEvento", ev.Id.ToString()).Click("BTNNuevaHabitacion")
@@ -45,6 +52,10 @@ Public Class AdminTests
         Assert.Equal(0, Count("habitaciones", "Id = @p0", hab("Id")))
 
         Insert("habitaciones", "tipo", "Suite", "hotel", h("Id"), "evento", ev.Id, "Precio", 120D)
+        ' A hotel without rooms shows none, not those of the hotel edited before.
+        Assert.Contains("Suite", b.Open("hoteles.aspx").Click("BTNeditar", name).Find("GRDEHabitaciones").TextContent)
+        b.Click("BTNeditar", vacio)
+        Assert.False(b.Has("GRDEHabitaciones") AndAlso b.Find("GRDEHabitaciones").TextContent.Contains("Suite"))
         b.Open("hoteles.aspx").Command("GRDHoteles", "Borrar", name)
         Assert.Equal(0, Count("hoteles", "Id = @p0", h("Id")))
         Assert.Equal(0, Count("habitaciones", "hotel = @p0", h("Id")))
@@ -92,10 +103,16 @@ Public Class AdminTests
         Assert.True(AFirst())
         b.Command("GRDTipos", "Sort$tipo")
         Assert.False(AFirst())
-        b.Command("GRDTipos", "Sort$permisos")
+        ' Edit opens the row clicked in the sorted grid.
+        Assert.Equal(z, b.Command("GRDTipos", "Editar", z).Value("TXTTipo"))
+        b.Command("GRDTipos", "Cancelar").Command("GRDTipos", "Sort$permisos")
         Assert.False(AFirst())
         b.Command("GRDTipos", "Sort$permisos")
         Assert.True(AFirst())
+        ' A type added after a sort is in the next one.
+        Dim nuevo = Unique("TipoN")
+        b.Type("TXTNuevoTipo", nuevo).Choose("DRPermiso", "2").Command("GRDTipos", "Añadir").Command("GRDTipos", "Sort$tipo")
+        Assert.Contains(nuevo, b.Text)
     End Sub
 
     <Fact>
@@ -107,7 +124,7 @@ Public Class AdminTests
         Dim clave = b.Value("TXTClave")
         Assert.InRange(clave.Length, 8, 10)
         Dim nif = Unique("U"), ap = Unique("Apellido"), area = Unique("Area")
-        b.Type("TXTCif", nif).Type("TXTMail", nif & "@prueba.es").Type("TXTNombre", "Pedro").Type("TXTApellidos", ap).Type("TXTArea", area)
+        b.Type("TXTCif", nif).Type("TXTMail", nif & "@prueba.es").Type("TXTNombre", "Pedro").Type("TXTApellidos", ap).Type("TXTArea", area).Type("TXTMovil", "699000000")
         b.Choose("DRTipo", t.Id.ToString()).Click("BTNGuardar")
         Dim u = Row("SELECT * FROM usuarios WHERE Id = @p0", nif)
         Assert.Equal(Of Object)(clave, u("clave"))
@@ -118,8 +135,9 @@ Public Class AdminTests
 
         b.Click("BTNeditar", ap)
         Assert.Equal(nif & "@prueba.es", b.Value("TXTMail"))
-        b.Type("TXTTelefono", "600111222").Click("BTNGuardar")
+        b.Type("TXTTelefono", "600111222").Type("TXTMovil", "").Click("BTNGuardar")
         Assert.Equal(Of Object)("600111222", Row("SELECT telefono FROM usuarios WHERE Id = @p0", nif)(0))
+        Assert.Equal(Of Object)(DBNull.Value, Row("SELECT movil FROM usuarios WHERE Id = @p0", nif)(0))
         Assert.Equal(Of Object)(clave, Row("SELECT clave FROM usuarios WHERE Id = @p0", nif)(0))
 
         For Each search In {("nif", nif), ("apellidos", ap.Substring(3)), ("area", area.Substring(2))}

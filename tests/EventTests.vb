@@ -62,6 +62,8 @@ Public Class EventTests
         Dim name = Unique("Evento")
         b.Type("TXTNombre", name).Type("TXTFInicio", "01/03/2031").Click("BTNGuardar")
         Assert.Equal(Of Object)(DBNull.Value, Row("SELECT cliente FROM eventos WHERE nombre = @p0", name)(0))
+        ' The last event is gone, so the next one's Id is not the last one's plus one.
+        Query("DELETE FROM eventos WHERE Id = @p0", [Event]().Id)
         b = Admin().Click("BTNEventos")
         name = Unique("Evento")
         b.Type("TXTNombre", name).Type("TXTFInicio", "10/03/2031").Type("TXTFFin", "12/03/2031").Type("TXTHInicio", "09:30")
@@ -87,14 +89,20 @@ Public Class EventTests
         Assert.Equal(Of Object)(name, ev("nombre"))
         Assert.True(b.Has("Finalizado"))
 
+        ' Only pictures are taken, each under its event's Id.
+        b.Upload("FUImagen", "notas.txt", Text.Encoding.UTF8.GetBytes("notas"))
+        Assert.Equal(Of Object)(DBNull.Value, Row("SELECT imagen FROM eventos WHERE Id = @p0", ev("Id"))(0))
+        Dim imagen = ev("Id") & "_" & name & ".png"
         b.Upload("FUImagen", name & ".png", Png)
-        Assert.Equal(Of Object)(name & ".png", Row("SELECT imagen FROM eventos WHERE Id = @p0", ev("Id"))(0))
+        Assert.Equal(Of Object)(imagen, Row("SELECT imagen FROM eventos WHERE Id = @p0", ev("Id"))(0))
         Dim src = b.Open("evento.aspx").Find("IMGEvento").GetAttribute("src")
-        Assert.EndsWith("Imagenes/logo_eventos/" & name & ".png", src)
-        b.Open(src).Open("Imagenes/logo_eventos/tumbs/tumb_" & name & ".png")
+        Assert.EndsWith("Imagenes/logo_eventos/" & imagen, src)
+        b.Open(src).Open("Imagenes/logo_eventos/tumbs/tumb_" & imagen)
         b.Open("evento.aspx").Click("BTNIBorrar")
         Assert.Equal(Of Object)(DBNull.Value, Row("SELECT imagen FROM eventos WHERE Id = @p0", ev("Id"))(0))
         Assert.EndsWith("Imagenes/CabeceraEventos.jpg", b.Find("IMGEvento").GetAttribute("src"))
+        ' A picture that can't be read fails the upload where the user sees it.
+        Assert.Throws(Of Xunit.Sdk.XunitException)(Sub() b.Upload("FUImagen", "rota.png", Text.Encoding.UTF8.GetBytes("rota")))
     End Sub
 
     <Fact>
@@ -141,9 +149,11 @@ Public Class EventTests
         Assert.Equal(Of Object)(#2031-06-20#, r("fFin"))
         Assert.Equal(Of Object)(c.Id, r("cliente"))
 
+        b.Upload("FUImagen", "notas.txt", Text.Encoding.UTF8.GetBytes("notas"))
+        Assert.Equal(Of Object)(DBNull.Value, Row("SELECT imagen FROM eventos WHERE Id = @p0", ev.Id)(0))
         b.Upload("FUImagen", name & ".png", Png)
-        Assert.Equal(Of Object)(name & ".png", Row("SELECT imagen FROM eventos WHERE Id = @p0", ev.Id)(0))
-        Assert.EndsWith("Imagenes/logo_eventos/" & name & ".png", b.Open("evento1.aspx").Find("IMGEvento").GetAttribute("src"))
+        Assert.Equal(Of Object)(ev.Id & "_" & name & ".png", Row("SELECT imagen FROM eventos WHERE Id = @p0", ev.Id)(0))
+        Assert.EndsWith("Imagenes/logo_eventos/" & ev.Id & "_" & name & ".png", b.Open("evento1.aspx").Find("IMGEvento").GetAttribute("src"))
         b.Click("BTNIBorrar")
         Assert.Equal(Of Object)(DBNull.Value, Row("SELECT imagen FROM eventos WHERE Id = @p0", ev.Id)(0))
     End Sub

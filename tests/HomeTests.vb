@@ -24,8 +24,16 @@ Public Class HomeTests
 
     <Fact>
     Public Sub EachHomeSendsOtherRolesToTheLogin()
-        Assert.Equal("validar.aspx", User(2, "default.aspx").Web.Open("Default.3.aspx").Path, ignoreCase:=True)
-        Assert.Equal("validar.aspx", Admin().Open("default.aspx").Path, ignoreCase:=True)
+        Dim coordinador = User(2, "default.aspx").Web
+        Assert.Equal("validar.aspx", coordinador.Open("Default.3.aspx").Path, ignoreCase:=True)
+        Dim inicio = Admin()
+        Assert.Equal("validar.aspx", inicio.Open("default.aspx").Path, ignoreCase:=True)
+        ' A postback of the administrator's home is sent to the login too, and does nothing.
+        Dim ev = [Event](Client().Id)
+        inicio.Open("Default.3.aspx")
+        coordinador.Url = inicio.Url
+        coordinador.Doc = inicio.Doc
+        Assert.Equal("validar.aspx", coordinador.Choose("CMBEventos", ev.Id.ToString()).Path, ignoreCase:=True)
     End Sub
 
     <Fact>

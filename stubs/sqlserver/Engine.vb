@@ -73,12 +73,12 @@ Public Module Engine
         Return parts.Where(Function(p) p.Trim() <> "").ToList()
     End Function
 
-    ''' <summary>T-SQL to SQLite: no dbo schema, SCOPE_IDENTITY(), and in CREATE TABLE identity keys and
+    ''' <summary>T-SQL to SQLite: no dbo schema, SCOPE_IDENTITY() and @@IDENTITY, and in CREATE TABLE identity keys and
     ''' case-insensitive text columns (SQL Server's default collation). Parameter names go lower case,
     ''' as T-SQL matches them regardless of case.</summary>
     Private Function Translate(s As String, hasParams As Boolean) As String
         s = Regex.Replace(s, "\[dbo\]\.|\bdbo\.", "", RegexOptions.IgnoreCase)
-        s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)", "last_insert_rowid()", RegexOptions.IgnoreCase)
+        s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", RegexOptions.IgnoreCase)
         If Regex.IsMatch(s, "^\s*CREATE\s+TABLE\b", RegexOptions.IgnoreCase) Then
             s = Regex.Replace(s, "\bint\s+IDENTITY\s*\(\s*1\s*,\s*1\s*\)(\s+NOT\s+NULL)?\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
             s = Regex.Replace(s, "\(\s*max\s*\)", "", RegexOptions.IgnoreCase)
