@@ -109,7 +109,7 @@ Public Class eventos
             ' count blank.
             Try
                 If Not lblCliente Is Nothing Then
-                    If Not IsDBNull(System.Web.UI.DataBinder.Eval(e.Row.DataItem, "cliente")) Then
+                    If Not IsDBNull(System.Web.UI.DataBinder.Eval(e.Row.DataItem, "[cliente]")) Then
                         adclientes.FillById(dsclientes.clientes, CInt(System.Web.UI.DataBinder.Eval(e.Row.DataItem, "cliente")))
                         lblCliente.Text = dsclientes.clientes(0).nombre
                     End If
