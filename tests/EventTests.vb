@@ -182,9 +182,11 @@ Public Class EventTests
         Assert.Equal(Of Object)(name, r("cuota"))
         Assert.Equal(Of Object)(99D, r("importe"))
         Assert.False(b.Has("TXTCuota"))
+        Assert.False(b.Find("TXTNCuota").HasAttribute("disabled"), "the new-fee form is back after an edit")
 
         b.Command("GRDCuotas", "Editar", name).Type("TXTImporte", "1").Command("GRDCuotas", "Cancelar")
         Assert.False(b.Has("TXTCuota"))
+        Assert.False(b.Find("TXTNCuota").HasAttribute("disabled"), "the new-fee form is back after a cancelled edit")
         Assert.Equal(Of Object)(99D, Row("SELECT importe FROM cuotas WHERE Id = @p0", r("Id"))(0))
         b.Command("GRDCuotas", "Borrar", name)
         Assert.Equal(0, Count("cuotas", "Id = @p0", r("Id")))
