@@ -377,7 +377,7 @@ Partial Public Class inscritos1
     End Sub
  
  
-    '''''' ALOJAMIENTO""""
+    '''''' ALOJAMIENTO ''''''
     Protected Sub LimpiaAlojamiento()
         Dim ds As New DSHoteles
         Dim ta As New DSHotelesTableAdapters.habitacionesTableAdapter
@@ -408,11 +408,11 @@ Partial Public Class inscritos1
     Protected Function CalculaAlojamiento(Habitacion As Integer, Optional Llegada As String = "", Optional Salida As String = "") As Decimal
         Dim dsevento As New DSEventos
         Dim tae As New DSEventosTableAdapters.eventosTableAdapter
-        Dim Total As Decimal
+        Dim Precio As Decimal
         Dim ds As New DSHoteles
         Dim ta As New DSHotelesTableAdapters.habitacionesTableAdapter
         ta.FillById(ds.habitaciones, Habitacion)
-        If ds.habitaciones(0).IsPrecioNull = False Then Total = ds.habitaciones(0).Precio Else Total = 0
+        If ds.habitaciones(0).IsPrecioNull = False Then Precio = ds.habitaciones(0).Precio Else Precio = 0
  
         tae.FillById(dsevento.eventos, Session("evento"))
         If Llegada = "" Then
@@ -422,7 +422,7 @@ Partial Public Class inscritos1
             If dsevento.eventos(0).IsfFinNull = False Then Salida = dsevento.eventos(0).fFin Else Salida = Now
         End If
         Dim Dias As Integer = DateDiff(DateInterval.Day, CDate(Llegada), CDate(Salida))
-        CalculaAlojamiento = Total * Dias
+        CalculaAlojamiento = Precio * Dias
     End Function
     Protected Sub LlenaGridAlojamiento()
         Dim ds As New DSHoteles
@@ -433,25 +433,25 @@ Partial Public Class inscritos1
         UPGAlojamiento.Update()
     End Sub
     Protected Sub BTNHNuevo_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles BTNHNuevo.Click
-        Dim ds2 As New DSHoteles
-        Dim ta2 As New DSHotelesTableAdapters.alojamientoTableAdapter
+        Dim ds As New DSHoteles
+        Dim ta As New DSHotelesTableAdapters.alojamientoTableAdapter
         Dim dse As New DSEventos
         Dim tae As New DSEventosTableAdapters.eventosTableAdapter
  
         Dim Fila As Integer
-        ta2.Fill(ds2.alojamiento)
-        ds2.alojamiento.Rows.Add()
-        If ds2.alojamiento.Rows.Count = 1 Then Fila = 0 Else Fila = ds2.alojamiento.Rows.Count - 1
-        ds2.alojamiento(Fila).habitacion = DRHabitacion.SelectedValue
+        ta.Fill(ds.alojamiento)
+        ds.alojamiento.Rows.Add()
+        If ds.alojamiento.Rows.Count = 1 Then Fila = 0 Else Fila = ds.alojamiento.Rows.Count - 1
+        ds.alojamiento(Fila).habitacion = DRHabitacion.SelectedValue
         tae.FillById(dse.eventos, Session("evento"))
-        If TXTHLlegada.Text <> "" Then ds2.alojamiento(Fila).llegada = TXTHLlegada.Text Else If dse.eventos(0).IsfInicioNull = False Then ds2.alojamiento(Fila).llegada = dse.eventos(0).fInicio
-        If TXTHSalida.Text <> "" Then ds2.alojamiento(Fila).salida = TXTHSalida.Text Else If dse.eventos(0).IsfFinNull = False Then ds2.alojamiento(Fila).salida = dse.eventos(0).fFin
-        ds2.alojamiento(Fila).total = CalculaAlojamiento(DRHabitacion.SelectedValue, TXTHLlegada.Text, TXTHSalida.Text)
-        ds2.alojamiento(Fila).evento = Session("evento")
-        ds2.alojamiento(Fila).inscrito = TXTId.Value
-        ds2.alojamiento(Fila).invitado = CHKHInvitado.Checked
+        If TXTHLlegada.Text <> "" Then ds.alojamiento(Fila).llegada = TXTHLlegada.Text Else If dse.eventos(0).IsfInicioNull = False Then ds.alojamiento(Fila).llegada = dse.eventos(0).fInicio
+        If TXTHSalida.Text <> "" Then ds.alojamiento(Fila).salida = TXTHSalida.Text Else If dse.eventos(0).IsfFinNull = False Then ds.alojamiento(Fila).salida = dse.eventos(0).fFin
+        ds.alojamiento(Fila).total = CalculaAlojamiento(DRHabitacion.SelectedValue, TXTHLlegada.Text, TXTHSalida.Text)
+        ds.alojamiento(Fila).evento = Session("evento")
+        ds.alojamiento(Fila).inscrito = TXTId.Value
+        ds.alojamiento(Fila).invitado = CHKHInvitado.Checked
  
-        ta2.Update(ds2.alojamiento)
+        ta.Update(ds.alojamiento)
         LimpiaAlojamiento()
         LlenaGridAlojamiento()
  
@@ -462,8 +462,8 @@ Partial Public Class inscritos1
     Protected Sub GRAlojamiento_RowDeleting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewDeleteEventArgs) Handles GRAlojamiento.RowDeleting
         Dim ds As New DSHoteles
         Dim ta As New DSHotelesTableAdapters.alojamientoTableAdapter
-        Dim client As String = GRAlojamiento.DataKeys(e.RowIndex).Value
-        ta.FillById(ds.alojamiento, client)
+        Dim Clave As String = GRAlojamiento.DataKeys(e.RowIndex).Value
+        ta.FillById(ds.alojamiento, Clave)
         ds.alojamiento(0).Delete()
         ta.Update(ds.alojamiento)
         LlenaGridAlojamiento()
@@ -517,8 +517,8 @@ Partial Public Class inscritos1
  
                 End If
             End If
-            Dim CHKHEIniciado As CheckBox = DirectCast(e.Row.FindControl("CHKHEInvitado"), CheckBox)
-            If CHKHEIniciado IsNot Nothing Then CHKHEIniciado.Checked = DataBinder.Eval(e.Row.DataItem, "invitado")
+            Dim CHKHEInvitado As CheckBox = DirectCast(e.Row.FindControl("CHKHEInvitado"), CheckBox)
+            If CHKHEInvitado IsNot Nothing Then CHKHEInvitado.Checked = DataBinder.Eval(e.Row.DataItem, "invitado")
             Dim IMGHInvitado As Image = DirectCast(e.Row.FindControl("IMGHInvitado"), Image)
             If IMGHInvitado IsNot Nothing Then
                 Dim VC As Boolean = DataBinder.Eval(e.Row.DataItem, "invitado") = True
@@ -635,8 +635,8 @@ Partial Public Class inscritos1
     Protected Sub GRDtrayectos_RowDeleting(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewDeleteEventArgs) Handles GRDtrayectos.RowDeleting
         Dim ds As New DSViajes
         Dim ta As New DSViajesTableAdapters.trallectosTableAdapter
-        Dim client As String = GRDtrayectos.DataKeys(e.RowIndex).Value
-        ta.FillById(ds.trallectos, client)
+        Dim Clave As String = GRDtrayectos.DataKeys(e.RowIndex).Value
+        ta.FillById(ds.trallectos, Clave)
         ds.trallectos(0).Delete()
         ta.Update(ds.trallectos)
         LlenaGridTrayectos()
@@ -650,18 +650,18 @@ Partial Public Class inscritos1
     Protected Sub GRDtrayectos_RowUpdating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewUpdateEventArgs) Handles GRDtrayectos.RowUpdating
         Dim ds As New DSViajes
         Dim ta As New DSViajesTableAdapters.trallectosTableAdapter
-        Dim variable As Integer = 0
+        Dim Fila As Integer = 0
         Dim actualizado As GridViewRow
         actualizado = GRDtrayectos.Rows(e.RowIndex)
         If Not actualizado Is Nothing Then
             Dim idActualizado As String = GRDtrayectos.DataKeys(e.RowIndex).Value
             ta.FillById(ds.trallectos, idActualizado)
-            ds.trallectos(variable).transporte = DirectCast(actualizado.FindControl("DRTTransporte"), DropDownList).SelectedValue
-            If DirectCast(actualizado.FindControl("TXTTEOrigen"), TextBox).Text <> "" Then ds.trallectos(variable).origen = DirectCast(actualizado.FindControl("TXTTEOrigen"), TextBox).Text
-            If DirectCast(actualizado.FindControl("TXTTEDestino"), TextBox).Text <> "" Then ds.trallectos(variable).destino = DirectCast(actualizado.FindControl("TXTTEDestino"), TextBox).Text
-            If DirectCast(actualizado.FindControl("TXTTESalida"), TextBox).Text <> "" Then ds.trallectos(variable).salida = CDate(DirectCast(actualizado.FindControl("TXTTESalida"), TextBox).Text)
-            If DirectCast(actualizado.FindControl("TXTTELlegada"), TextBox).Text <> "" Then ds.trallectos(variable).llegada = CDate(DirectCast(actualizado.FindControl("TXTTELlegada"), TextBox).Text)
-            If DirectCast(actualizado.FindControl("TXTTELocalizador"), TextBox).Text <> "" Then ds.trallectos(variable).localizador = DirectCast(actualizado.FindControl("TXTTELocalizador"), TextBox).Text
+            ds.trallectos(Fila).transporte = DirectCast(actualizado.FindControl("DRTTransporte"), DropDownList).SelectedValue
+            If DirectCast(actualizado.FindControl("TXTTEOrigen"), TextBox).Text <> "" Then ds.trallectos(Fila).origen = DirectCast(actualizado.FindControl("TXTTEOrigen"), TextBox).Text
+            If DirectCast(actualizado.FindControl("TXTTEDestino"), TextBox).Text <> "" Then ds.trallectos(Fila).destino = DirectCast(actualizado.FindControl("TXTTEDestino"), TextBox).Text
+            If DirectCast(actualizado.FindControl("TXTTESalida"), TextBox).Text <> "" Then ds.trallectos(Fila).salida = CDate(DirectCast(actualizado.FindControl("TXTTESalida"), TextBox).Text)
+            If DirectCast(actualizado.FindControl("TXTTELlegada"), TextBox).Text <> "" Then ds.trallectos(Fila).llegada = CDate(DirectCast(actualizado.FindControl("TXTTELlegada"), TextBox).Text)
+            If DirectCast(actualizado.FindControl("TXTTELocalizador"), TextBox).Text <> "" Then ds.trallectos(Fila).localizador = DirectCast(actualizado.FindControl("TXTTELocalizador"), TextBox).Text
             ta.Update(ds.trallectos)
             GRDtrayectos.EditIndex = -1
             LlenaGridTrayectos()

@@ -18,11 +18,11 @@ Public Class WFRAPoblacion
         If TXTFInicio.Text = "" Then TXTFInicio.Text = "01/01/" & anyo
         ' Bound once; on postback view state restores the types and keeps the user's selection.
         If Not IsPostBack Then
-            Dim DSTipoEventos As New DSTipos
-            Dim ADTipoEventos As New DSTiposTableAdapters.tiposTableAdapter
-            ADTipoEventos.Fill(DSTipoEventos.tipos)
+            Dim DSTiposUsuario As New DSTipos
+            Dim ADTiposUsuario As New DSTiposTableAdapters.tiposTableAdapter
+            ADTiposUsuario.Fill(DSTiposUsuario.tipos)
 
-            DropDownList1.DataSource = DSTipoEventos
+            DropDownList1.DataSource = DSTiposUsuario
             DropDownList1.DataTextField = "tipo"
             DropDownList1.DataValueField = "Id"
             DropDownList1.DataBind()
@@ -30,11 +30,11 @@ Public Class WFRAPoblacion
     End Sub
 
     Protected Sub BTNBuscar_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles BTNBuscar.Click
-        Dim DSEventos As New DSInformes
-        Dim ADEventos As New DSInformesTableAdapters.Estadisticas_tipoTableAdapter
+        Dim DSEstadisticas As New DSInformes
+        Dim ADEstadisticas As New DSInformesTableAdapters.Estadisticas_tipoTableAdapter
         ' CInt throws when the type list is empty; CDate parses by current culture and throws on
         ' text it cannot read.
-        ADEventos.Fill(DSEventos.Estadisticas_tipo, CInt(DropDownList1.SelectedValue), CDate(TXTFInicio.Text), CDate(TXTFFin.Text))
+        ADEstadisticas.Fill(DSEstadisticas.Estadisticas_tipo, CInt(DropDownList1.SelectedValue), CDate(TXTFInicio.Text), CDate(TXTFFin.Text))
         RVEstadisticaPoblacion.LocalReport.Refresh()
     End Sub
 End Class

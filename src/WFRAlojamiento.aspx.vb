@@ -19,11 +19,11 @@ Public Class WFRAlojamiento
         ' View state keeps the items and the selection across postbacks; rebinding would reset the
         ' chosen type.
         If Not IsPostBack Then
-            Dim DSTipoEventos As New DSTipos
-            Dim ADTipoEventos As New DSTiposTableAdapters.tiposTableAdapter
-            ADTipoEventos.Fill(DSTipoEventos.tipos)
+            Dim DSTiposUsuario As New DSTipos
+            Dim ADTiposUsuario As New DSTiposTableAdapters.tiposTableAdapter
+            ADTiposUsuario.Fill(DSTiposUsuario.tipos)
 
-            DropDownList1.DataSource = DSTipoEventos
+            DropDownList1.DataSource = DSTiposUsuario
             DropDownList1.DataTextField = "tipo"
             DropDownList1.DataValueField = "Id"
             DropDownList1.DataBind()
@@ -31,11 +31,11 @@ Public Class WFRAlojamiento
     End Sub
 
     Protected Sub BTNBuscar_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles BTNBuscar.Click
-        Dim DSEventos As New DSInformes
-        Dim ADEventos As New DSInformesTableAdapters.Estadisticas_tipoTableAdapter
+        Dim DSEstadisticas As New DSInformes
+        Dim ADEstadisticas As New DSInformesTableAdapters.Estadisticas_tipoTableAdapter
         ' CDate follows the current culture, so the day-first defaults need a day-first culture;
         ' text it cannot parse throws.
-        ADEventos.Fill(DSEventos.Estadisticas_tipo, CInt(DropDownList1.SelectedValue), CDate(TXTFInicio.Text), CDate(TXTFFin.Text))
+        ADEstadisticas.Fill(DSEstadisticas.Estadisticas_tipo, CInt(DropDownList1.SelectedValue), CDate(TXTFInicio.Text), CDate(TXTFFin.Text))
         RVEstadisticas.LocalReport.Refresh()
     End Sub
 End Class

@@ -46,7 +46,7 @@ Partial Public Class cuotas
 
     Protected Sub BTNNuevo_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles BTNNuevo.Click
         Dim ds As New beldaria.DSCuotas
-        Dim lID As Integer
+        Dim fila As Integer
         Dim adap As New DSCuotasTableAdapters.cuotasTableAdapter
         'rellenar dataset desde la tabla
         adap.Fill(ds.cuotas)
@@ -54,24 +54,24 @@ Partial Public Class cuotas
         ds.cuotas.Rows.Add()
         'obtener el ID de la columna a actualizar(la ultima)
         If ds.cuotas.Rows.Count = 1 Then
-            lID = 0
+            fila = 0
         Else
             ' The new row is at index Count - 1: with 5 fees loaded, the count becomes 6 and the
             ' index is 5.
-            lID = ds.cuotas.Rows.Count - 1
+            fila = ds.cuotas.Rows.Count - 1
         End If
         'asignar los datos descritos en el formulario
         'Asignar los datos al dataset
-        ds.cuotas(lID).cuota = TXTNCuota.Text
+        ds.cuotas(fila).cuota = TXTNCuota.Text
         ' An empty amount leaves importe at the column default.
         If TXTNImporte.Text <> "" Then
-            ds.cuotas(lID).importe = CDec(TXTNImporte.Text)
+            ds.cuotas(fila).importe = CDec(TXTNImporte.Text)
         End If
         ' A selected value of 0 leaves tipo unset.
         If DRNTipo.SelectedValue <> 0 Then
-            ds.cuotas(lID).tipo = CInt(DRNTipo.SelectedValue)
+            ds.cuotas(fila).tipo = CInt(DRNTipo.SelectedValue)
         End If
-        ds.cuotas(lID).evento = CInt(Session("evento"))
+        ds.cuotas(fila).evento = CInt(Session("evento"))
         'Guardar el registro en la tabla
         adap.Update(ds.cuotas)
         'Reset del formulario

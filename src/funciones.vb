@@ -21,7 +21,7 @@ Public Class funciones
         imageT.Dispose()
     End Sub
     
-    Public Shared Sub borar_archivo(ruta As String, archivo As String)
+    Public Shared Sub borrar_archivo(ruta As String, archivo As String)
         If File.Exists(ruta & archivo) Then
             File.Delete(ruta & archivo)
         End If

@@ -372,12 +372,12 @@ Public Class hoteles
 
     Protected Sub GRDEHabitaciones_RowUpdating(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewUpdateEventArgs) Handles GRDEHabitaciones.RowUpdating
         Dim dshotel As New DSHoteles()
-        Dim adhotel As New DSHotelesTableAdapters.habitacionesTableAdapter()
+        Dim adhabitaciones As New DSHotelesTableAdapters.habitacionesTableAdapter()
         Dim Clave As String
         Clave = Me.GRDEHabitaciones.DataKeys(e.RowIndex).Value
         Dim fila As GridViewRow = Me.GRDEHabitaciones.Rows(e.RowIndex)
         If (fila Is Nothing) = False Then
-            adhotel.FillById(dshotel.habitaciones, Clave)
+            adhabitaciones.FillById(dshotel.habitaciones, Clave)
             If CType(fila.FindControl("TXTHTipo"), TextBox).Text <> "" Then
                 dshotel.habitaciones(0).tipo = CType(fila.FindControl("TXTHTipo"), TextBox).Text
             End If
@@ -392,7 +392,7 @@ Public Class hoteles
                 dshotel.habitaciones(0).evento = CType(fila.FindControl("DRHEvento"), DropDownList).SelectedValue
             End If
 
-            adhotel.Update(dshotel.habitaciones)
+            adhabitaciones.Update(dshotel.habitaciones)
             Me.GRDEHabitaciones.EditIndex = -1
             Me.llenarGridHabitaciones(Me.TXTId.Value)
             UPHabitaciones.Update()

@@ -330,12 +330,12 @@ Public Class inscritos
     End Sub
     Protected Sub BTNeditar_Click(sender As Object, e As System.EventArgs)
         'seleccionamos el control del row pulsado
-        Dim BtnEliminar As ImageButton
-        BtnEliminar = DirectCast(sender, ImageButton)
+        Dim Boton As ImageButton
+        Boton = DirectCast(sender, ImageButton)
         'informamos la fila 
         Dim FilaRecord As GridViewRow
         'obtenemos las coordenadas de la fila
-        FilaRecord = BtnEliminar.NamingContainer
+        FilaRecord = Boton.NamingContainer
         'Variable para obtener la Clave del record seleccionado
         Dim Id As String
 
@@ -766,14 +766,14 @@ Public Class inscritos
             End If
 
 
-            Dim IMGePagado As Image = e.Row.FindControl("IMGHPagado")
+            Dim IMGPagado As Image = e.Row.FindControl("IMGHPagado")
 
             'si existeinformamos url
-            If Not IMGePagado Is Nothing Then
+            If Not IMGPagado Is Nothing Then
                 If DataBinder.Eval(e.Row.DataItem, "pagado") = True Then
-                    IMGePagado.ImageUrl = "~/Imagenes/checked/checked.png"
+                    IMGPagado.ImageUrl = "~/Imagenes/checked/checked.png"
                 Else
-                    IMGePagado.ImageUrl = "~/Imagenes/checked/checkbox.png"
+                    IMGPagado.ImageUrl = "~/Imagenes/checked/checkbox.png"
                 End If
             End If
         End If

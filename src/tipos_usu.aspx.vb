@@ -36,7 +36,7 @@ Public Class tipos_usu
             ' and bound.
             Dim campotipo As TextBox = CType(Me.GRDTipos.FooterRow.FindControl("TXTNuevoTipo"), TextBox)
             Dim campocolor As TextBox = CType(Me.GRDTipos.FooterRow.FindControl("TXTNuevoColor"), TextBox)
-            Dim campocolorpermiso As DropDownList = CType(Me.GRDTipos.FooterRow.FindControl("DRPermiso"), DropDownList)
+            Dim campopermiso As DropDownList = CType(Me.GRDTipos.FooterRow.FindControl("DRPermiso"), DropDownList)
 
             'creamos un objeto de dataset
             Dim DS As New DSTipos
@@ -71,7 +71,7 @@ Public Class tipos_usu
             End If
             ' CInt needs a numeric SelectedValue; 1, 2 and 3 are the levels that RowDataBound
             ' turns into role names.
-            DS.tipos(numerofila).permisos = CInt(campocolorpermiso.SelectedValue)
+            DS.tipos(numerofila).permisos = CInt(campopermiso.SelectedValue)
 
             ' actualizamos la BD con el método Update de la clase adaptadora, para lo que
             'le pasamos el dataset subyacente, introduciendo los datos
