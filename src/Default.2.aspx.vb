@@ -227,8 +227,7 @@ Partial Public Class inscritos1
             If LBLNombre IsNot Nothing Then LBLNombre.Text = DataBinder.Eval(e.Row.DataItem, "nombre") & " " & DataBinder.Eval(e.Row.DataItem, "apellidos")
             Dim bt As ImageButton = DirectCast(e.Row.FindControl("BTNGContactado"), ImageButton)
             If bt IsNot Nothing Then
-                Dim v As Boolean = (DataBinder.Eval(e.Row.DataItem, "contactado") = True)
-                If v = True Then
+                If DataBinder.Eval(e.Row.DataItem, "contactado") = True Then
                     bt.ImageUrl = "~/Imagenes/checked/checked.png"
                 Else
                     bt.ImageUrl = "~/Imagenes/checked/checkbox.png"
@@ -236,8 +235,7 @@ Partial Public Class inscritos1
             End If
             Dim bt2 As ImageButton = DirectCast(e.Row.FindControl("BTNGConfirmado"), ImageButton)
             If bt2 IsNot Nothing Then
-                Dim v As Boolean = (DataBinder.Eval(e.Row.DataItem, "confirmado") = True)
-                If v = True Then
+                If DataBinder.Eval(e.Row.DataItem, "confirmado") = True Then
                     bt2.ImageUrl = "~/Imagenes/checked/checked.png"
                 Else
                     bt2.ImageUrl = "~/Imagenes/checked/checkbox.png"
@@ -385,8 +383,7 @@ Partial Public Class inscritos1
         If ds.habitaciones.Rows.Count > 0 Then
             Dim Col As System.Data.DataColumn = New DataColumn("hotel_habitacion", Type.GetType("System.String"))
             ds.habitaciones.Columns.Add(Col)
-            Dim Valor As Integer = ds.habitaciones.Rows.Count
-            For i = 0 To Valor - 1
+            For i = 0 To ds.habitaciones.Rows.Count - 1
                 Dim ds2 As New DSHoteles
                 Dim ta2 As New DSHotelesTableAdapters.hotelesTableAdapter
                 ta2.FillById(ds2.hoteles, ds.habitaciones(i).hotel)
@@ -502,8 +499,7 @@ Partial Public Class inscritos1
                 If ds.habitaciones.Rows.Count > 0 Then
                     Dim Col As System.Data.DataColumn = New DataColumn("hotel_habitacion", Type.GetType("System.String"))
                     ds.habitaciones.Columns.Add(Col)
-                    Dim Valor As Integer = ds.habitaciones.Rows.Count
-                    For i = 0 To Valor - 1
+                    For i = 0 To ds.habitaciones.Rows.Count - 1
                         Dim ds2 As New DSHoteles
                         Dim ta2 As New DSHotelesTableAdapters.hotelesTableAdapter
                         ta2.FillById(ds2.hoteles, ds.habitaciones(i).hotel)
@@ -521,8 +517,7 @@ Partial Public Class inscritos1
             If CHKHEInvitado IsNot Nothing Then CHKHEInvitado.Checked = DataBinder.Eval(e.Row.DataItem, "invitado")
             Dim IMGHInvitado As Image = DirectCast(e.Row.FindControl("IMGHInvitado"), Image)
             If IMGHInvitado IsNot Nothing Then
-                Dim VC As Boolean = DataBinder.Eval(e.Row.DataItem, "invitado") = True
-                If VC = True Then
+                If DataBinder.Eval(e.Row.DataItem, "invitado") = True Then
                     IMGHInvitado.ImageUrl = "~/Imagenes/checked/checked.png"
                 Else
                     IMGHInvitado.ImageUrl = "~/Imagenes/checked/checkbox.png"
@@ -532,8 +527,7 @@ Partial Public Class inscritos1
             If CHKHEPagado IsNot Nothing Then CHKHEPagado.Checked = DataBinder.Eval(e.Row.DataItem, "pagado")
             Dim IMGHPagado As Image = DirectCast(e.Row.FindControl("IMGHPagado"), Image)
             If IMGHPagado IsNot Nothing Then
-                Dim VC As Boolean = DataBinder.Eval(e.Row.DataItem, "pagado") = True
-                If VC = True Then
+                If DataBinder.Eval(e.Row.DataItem, "pagado") = True Then
                     IMGHPagado.ImageUrl = "~/Imagenes/checked/checked.png"
                 Else
                     IMGHPagado.ImageUrl = "~/Imagenes/checked/checkbox.png"

@@ -103,9 +103,8 @@ Partial Public Class cuotas
                 'Asignar el valor de la propiedad DESCRIPCIÓN al texto de la etiqueta
                 LbINFTipo.Text = ds.tipos(0).tipo
                 If ds.tipos(0).color <> "" Then
-                    Dim colorTipo As String = ds.tipos(0).color
                     ' The colour is stored without '#', so "FF0000" becomes "#FF0000".
-                    e.Row.BackColor = Color.FromName("#" + colorTipo)
+                    e.Row.BackColor = Color.FromName("#" + ds.tipos(0).color)
                 End If
             End If
             ' DRTipo exists only in the row being edited.
@@ -149,8 +148,6 @@ Partial Public Class cuotas
     End Sub
 
     Protected Sub GRDCuotas_RowEditing(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewEditEventArgs) Handles GRDCuotas.RowEditing
-        Dim ds As New DSCuotas
-        Dim adap As New DSCuotasTableAdapters.cuotasTableAdapter
         'deshabilitar el panel que contiene los controles de creación de una cuota nueva, para evitar errores de juventud
         Cuota_Nueva.Enabled = False
         GRDCuotas.EditIndex = e.NewEditIndex

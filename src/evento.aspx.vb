@@ -63,7 +63,7 @@ Public Class evento
             If Not dsEventos.eventos(0).IsaccionesNull Then
                 TXTAccciones.Text = dsEventos.eventos(0).acciones
             End If
-            CHKBloqueada.Checked = CBool(dsEventos.eventos(0).bloqueada)
+            CHKBloqueada.Checked = dsEventos.eventos(0).bloqueada
             If Not dsEventos.eventos(0).IsclienteNull Then
                 DRCliente.SelectedValue = dsEventos.eventos(0).cliente
             End If

@@ -95,9 +95,7 @@ Public Class eventos
     Protected Sub GRDEventos_RowDataBound(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewRowEventArgs) Handles GRDEventos.RowDataBound
         If e.Row.RowType = DataControlRowType.DataRow Then
             If System.Web.UI.DataBinder.Eval(e.Row.DataItem, "finalizado") = True Then
-                Dim colorRojo As System.Drawing.Color
-                colorRojo = System.Drawing.Color.FromName("#ff9999")
-                e.Row.BackColor = colorRojo
+                e.Row.BackColor = System.Drawing.Color.FromName("#ff9999")
             End If
 
             ' Each data row runs two more queries, one for its client and one for its registrants,

@@ -168,7 +168,7 @@ Public Class hoteles
             adhoteles.Update(dshotel.hoteles)
             adhabitaciones.FillByHotel(dshotelescuentas.habitaciones, Clave)
             If dshotelescuentas.habitaciones.Rows.Count > 0 Then
-                For indice As Integer = 0 To dshotelescuentas.habitaciones.Rows.Count - 1 Step 1
+                For indice As Integer = 0 To dshotelescuentas.habitaciones.Rows.Count - 1
                     dshotelescuentas.habitaciones(indice).Delete()
                 Next
                 adhabitaciones.Update(dshotelescuentas.habitaciones)

@@ -129,7 +129,7 @@ Public Class inscritos
         Dim DSInscritos As New DSInscritos
         Dim Adaptador As New beldaria.DSInscritosTableAdapters.inscritosTableAdapter
         Adaptador.FillById(DSInscritos.inscritos, CInt(Clave))
-        Return DSInscritos.inscritos.Rows.Count > 0 AndAlso CInt(DSInscritos.inscritos(0).evento) = CInt(Session("evento"))
+        Return DSInscritos.inscritos.Rows.Count > 0 AndAlso DSInscritos.inscritos(0).evento = CInt(Session("evento"))
     End Function
     Protected Sub Llenagrid(Optional ByVal Criterio As String = "", Optional ByVal Parametro As String = "")
 
@@ -279,7 +279,7 @@ Public Class inscritos
                     Etiqueta.Text = DSCuotas.cuotas(0).cuota
 
                     Etiqueta = e.Row.FindControl("LBLDTipo")
-                    Adaptadorti.FillById(DSTipo.tipos, (DSCuotas.cuotas(0).tipo))
+                    Adaptadorti.FillById(DSTipo.tipos, DSCuotas.cuotas(0).tipo)
                     If DSTipo.tipos(0).color <> "" Then e.Row.BackColor = Drawing.Color.FromName("#" + DSTipo.tipos(0).color)
                     Adaptadorti.FillById(DSTipo.tipos, DataBinder.Eval(e.Row.DataItem, "tipo_usu"))
                     If DSTipo.tipos(0).color <> "" Then
@@ -599,9 +599,8 @@ Public Class inscritos
             End If
         End If
         Total = DateDiff(DateInterval.Day, CDate(Llegada), CDate(Salida))
-        Dim TotalHabitacion As Decimal = Precio * Total
 
-        Return TotalHabitacion
+        Return Precio * Total
 
     End Function
     Protected Sub LlenaGridAlojamiento()

@@ -145,7 +145,7 @@ Partial Public Class usuarios
 
     Protected Sub BTNBuscar_Click(sender As Object, e As ImageClickEventArgs) Handles BTNBuscar.Click
         If DRBusqueda.SelectedValue = "tipo" Then
-            llenarGridusuarios(("tipo"), DRBTipo.SelectedValue)
+            llenarGridusuarios("tipo", DRBTipo.SelectedValue)
             criterio = "tipo"
             parametro = DRBTipo.SelectedValue
         Else
