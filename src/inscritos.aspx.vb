@@ -566,7 +566,7 @@ Public Class inscritos
     End Sub
     Protected Function CalculaAlojamiento(ByVal Habitacion As Integer, Optional ByVal Llegada As String = "", Optional ByVal Salida As String = "") As Decimal
 
-        Dim Total As Integer
+        Dim Dias As Integer
         Dim DSEventos As New DSEventos
         Dim AdaptadorEventos As New beldaria.DSEventosTableAdapters.eventosTableAdapter
         Dim DSHoteles As New DSHoteles
@@ -598,9 +598,9 @@ Public Class inscritos
                 Salida = Now()
             End If
         End If
-        Total = DateDiff(DateInterval.Day, CDate(Llegada), CDate(Salida))
+        Dias = DateDiff(DateInterval.Day, CDate(Llegada), CDate(Salida))
 
-        Return Precio * Total
+        Return Precio * Dias
 
     End Function
     Protected Sub LlenaGridAlojamiento()
